@@ -1,0 +1,4 @@
+Partial Class frmヘロン詳細設定
+    Inherits System.Windows.Forms.Form
+
+End Class

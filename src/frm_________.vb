@@ -1,0 +1,541 @@
+Partial Public Class frmヘロンデータシート
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents Panel3 As System.Windows.Forms.Panel
+    Friend WithEvents LVＨ基本 As System.Windows.Forms.ListView
+    Friend WithEvents LV数量表 As System.Windows.Forms.ListView
+
+    Dim w As String
+
+    Private Sub frmヘロンデータシート_Load _
+       (ByVal sender As System.Object,
+        ByVal e As System.EventArgs) _
+        Handles MyBase.Load
+        Dim f As New frmMain
+        ' Every handler works through fＨデータ, so it must point at this instance before any click is
+        ' handled.
+        fＨデータ = Me
+        Panel1.Visible = True
+        Panel3.Visible = False
+    End Sub
+    Private Sub Panel1_MouseDown _
+(ByVal sender As Object,
+ ByVal e As System.Windows.Forms.MouseEventArgs) _
+ Handles Panel1.MouseDown
+        'Panel1のMouseDownイベントハンドラ
+        Dim w1 As Double 'フォームの幅
+        Dim h1 As Double 'フォームの高さ
+
+        w1 = fＨデータ.Width
+        h1 = fＨデータ.Height
+        'A1-A4用紙を計算式に乱入する
+        If fＨデータ.LVＨ基本.Items(1).SubItems(11).Text = "A1" Then
+
+            w = "1.0"
+        ElseIf fＨデータ.LVＨ基本.Items(1).SubItems(11).Text = "A2" Then
+
+            w = "0.7"
+        ElseIf fＨデータ.LVＨ基本.Items(1).SubItems(11).Text = "A3" Then
+
+            w = "0.5"
+        ElseIf fＨデータ.LVＨ基本.Items(1).SubItems(11).Text = "A4" Then
+
+            w = "0.35"
+        End If
+
+        If e.Button <> System.Windows.Forms.MouseButtons.Right Then
+            '右クリック以外のとき
+            If fＨデータ.LVＨ基本.Items(7).SubItems(9).Text = w Then
+                ' 1 / (2600 / h1) is h1 / 2600, so a form 650 high gives 0.25. The Double is
+                ' turned into text on assignment, so it will not equal w on the next click.
+                fＨデータ.LVＨ基本.Items(7).SubItems(9).Text = 1 / (2600 / h1)
+                fＨデータ.LVＨ基本.Items(7).SubItems(10).Text = 1 / (2600 / h1)
+            Else
+                fＨデータ.LVＨ基本.Items(7).SubItems(9).Text = w
+                fＨデータ.LVＨ基本.Items(7).SubItems(10).Text = w
+            End If
+            ' Hiding and showing the panel again makes it repaint with the new scale.
+            fＨデータ.Panel1.Visible = False
+            fＨデータ.Panel1.Visible = True
+
+        End If
+    End Sub
+    Private Sub Panel3_MouseDown _
+    (ByVal sender As Object,
+     ByVal e As System.Windows.Forms.MouseEventArgs) _
+     Handles Panel3.MouseDown
+        'Panel3のMouseDownイベントハンドラ
+        Dim h1 As Double 'フォームの高さ
+        h1 = fＨデータ.Height
+
+        If e.Button <> System.Windows.Forms.MouseButtons.Right Then
+            '右クリック以外のとき
+            If fＨデータ.LVＨ基本.Items(7).SubItems(9).Text = "1.0" Then
+                ' h1 / 1300, so a form 650 high gives 0.5. Any text other than "1.0", including
+                ' the "1" the table commands store, goes to "1.0" instead.
+                fＨデータ.LVＨ基本.Items(7).SubItems(9).Text = 1 / (1300 / h1)
+                fＨデータ.LVＨ基本.Items(7).SubItems(10).Text = 1 / (1300 / h1)
+            Else
+                fＨデータ.LVＨ基本.Items(7).SubItems(9).Text = "1.0"
+                fＨデータ.LVＨ基本.Items(7).SubItems(10).Text = "1.0"
+            End If
+
+            fＨデータ.Panel3.Visible = False
+            fＨデータ.Panel3.Visible = True
+
+        End If
+    End Sub
+    Private Sub Cmnuデータ入力_Click _
+     (ByVal sender As Object,
+      ByVal e As System.EventArgs)
+        'Cmnuデータ入力のClickイベントハンドラ
+        Dim f As New frmヘロン入力
+        ' Modal, so this form waits until the input dialog closes.
+        f.ShowDialog()
+    End Sub
+    Private Sub Cmnu作図詳細_Click _
+     (ByVal sender As Object,
+      ByVal e As System.EventArgs)
+        'Cmnu作図詳細のClickイベントハンドラ
+        Dim f As New frmヘロン詳細設定
+        f.ShowDialog()
+    End Sub
+
+    Private Sub Cmnu線反転_Click _
+       (ByVal sender As Object,
+        ByVal e As System.EventArgs)
+        'Cmnu線反転のClickイベントハンドラ
+        Dim f As New frm線反転
+        ' Only the exact text "0" blocks the dialog.
+        If fＨデータ.LVＨ基本.Items(8).SubItems(1).Text = "0" Then
+            MessageBox.Show("線反転するデータは有りません。",
+            "ＨＳヘロン＆平積展開図", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            Exit Sub
+        End If
+        f.ShowDialog()
+
+    End Sub
+    Private Sub Cmnu展開図_Click _
+    (ByVal sender As Object,
+     ByVal e As System.EventArgs)
+        'Cmnu展開図のClickイベントハンドラ
+        '作図画面タブのグループに切り替える
+        '作図画面タブ-Enter1回
+        If fＨデータ.LVＨ基本.Items(7).SubItems(2).Text = "ヘロン展開図" Then
+            MessageBox.Show("すでに展開図が表示されています。",
+            "ＨＳヘロン＆平積展開図", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            Exit Sub
+        End If
+        '作図画面タブのグループに切り替える
+        '作図画面タブ-Enter1回
+        fMain.TB1反転.Enabled = True
+        fMain.TB1CAD.Enabled = True
+        fMain.TB1DXF.Enabled = True
+        ' Excel output is off in the drawing view and on only in the Heron and flat tables.
+        fMain.TB1Excel.Enabled = False
+
+        fMain.TS区切線1.Visible = True
+        fMain.TB2実測値.Visible = True
+        fMain.TS区切線2.Visible = True
+        fMain.TSB展開数量.Visible = True
+        fMain.TS区切線3.Visible = True
+        fMain.TSB幅員種別.Visible = True
+        fMain.TS区切線4.Visible = True
+        fMain.TSLabel数量表サイズ.Visible = True
+        fMain.TSB数量表サイズ.Visible = True
+        fMain.TS区切線5.Visible = True
+        fMain.TSLabel表題サイズ.Visible = True
+        fMain.TSB表題サイズ.Visible = True
+
+        fMain.ヘロン前へ.Visible = False
+        fMain.TS区切線7.Visible = False
+        fMain.TB表番号.Visible = False
+        fMain.TS区切線8.Visible = False
+        fMain.ヘロン次へ.Visible = False
+        fMain.TS区切線9.Visible = False
+        fMain.TSLabel3.Visible = False
+        fMain.Lﾍﾛﾝ数.Visible = False
+        fMain.L表名1.Visible = False
+
+        '図面ｻｲｽﾞを表示する-Enter1回
+        '控除を表示する-Enter1回　変更なし-Enter3回　
+        fMain.GBox表示種別.Visible = True
+        fMain.GBox図面ｻｲｽﾞ.Visible = True
+        fMain.GBox控除.Visible = False
+        'MainのTB番号1にテキスト"1"を入れる
+
+        fMain.TB番号1.Text = 1
+        ' The drawing page count is the sum of two fields. CInt throws on text that is not a
+        ' number.
+        fMain.L図面数1.Text = CInt(fＨデータ.LVＨ基本.Items(1).SubItems(8).Text) + _
+                              CInt(fＨデータ.LVＨ基本.Items(7).SubItems(1).Text)
+
+        ' This compares text, not numbers. Any count whose text sorts after "0", such as "5" or
+        ' "12", counts as data present.
+        If fＨデータ.LVＨ基本.Items(2).SubItems(1).Text > "0" Then
+            fMain.Checkヘロン.Checked = True
+        Else
+            fMain.Checkヘロン.Checked = False
+        End If
+        If fＨデータ.LVＨ基本.Items(8).SubItems(1).Text > "0" Or _
+           fＨデータ.LVＨ基本.Items(4).SubItems(1).Text > "0" Then
+            fMain.Check平積.Checked = True
+        Else
+            fMain.Check平積.Checked = False
+        End If
+        'MainのTB2実測値の表示と文字の色を切り替える
+        If fＨデータ.LVＨ基本.Items(3).SubItems(5).Text = "2" Then
+
+            fMain.TB2実測値無し.Checked = True
+            fMain.TB2実測値_赤.Checked = False
+            fMain.TB2実測値_青.Checked = False
+            fMain.TB2実測値_緑.Checked = False
+            fMain.TB2実測値.Text = "実測無"
+            fMain.TB2実測値.ForeColor = Color.Black
+
+        ElseIf fＨデータ.LVＨ基本.Items(3).SubItems(6).Text = "1" Then
+
+            fMain.TB2実測値無し.Checked = False
+            fMain.TB2実測値_赤.Checked = True
+            fMain.TB2実測値_青.Checked = False
+            fMain.TB2実測値_緑.Checked = False
+
+            fMain.TB2実測値.Text = "実測赤"
+            fMain.TB2実測値.ForeColor = Color.Red
+        ElseIf fＨデータ.LVＨ基本.Items(3).SubItems(6).Text = "2" Then
+
+            fMain.TB2実測値無し.Checked = False
+            fMain.TB2実測値_赤.Checked = False
+            fMain.TB2実測値_青.Checked = True
+            fMain.TB2実測値_緑.Checked = False
+            fMain.TB2実測値.Text = "実測青"
+            fMain.TB2実測値.ForeColor = Color.Blue
+        Else
+            fMain.TB2実測値無し.Checked = False
+            fMain.TB2実測値_赤.Checked = False
+            fMain.TB2実測値_青.Checked = False
+            fMain.TB2実測値_緑.Checked = True
+            fMain.TB2実測値.Text = "実測緑"
+            fMain.TB2実測値.ForeColor = Color.Green
+
+        End If
+        fＨデータ.Panel1.Visible = True
+        fＨデータ.Panel3.Visible = False
+        ' Items(7).SubItems(2) records the current view, and each command checks it first to
+        ' refuse showing the same view twice. It is set last, so a failure in an earlier step
+        ' leaves the old marker.
+        fＨデータ.LVＨ基本.Items(7).SubItems(2).Text = "ヘロン展開図"
+    End Sub
+
+    Private Sub CmnuH数量表_Click _
+(ByVal sender As Object,
+ ByVal e As System.EventArgs)
+
+        'CmnuH数量表のClickイベントハンドラ
+
+        '作図画面タブのグループに切り替える
+        '作図画面タブ-Enter1回
+        If fＨデータ.LVＨ基本.Items(7).SubItems(2).Text = "ヘロン計算書" Then
+            MessageBox.Show("すでにヘロン計算書が表示されています。",
+            "ＨＳヘロン＆平積展開図", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            Exit Sub
+        End If
+
+        If fＨデータ.LVＨ基本.Items(2).SubItems(1).Text > "0" Then
+            ' Text comparison: "2" and "10" both pass, "1" does not. A value that passes is taken
+            ' as the page count as it stands.
+            If fＨデータ.LVＨ基本.Items(6).SubItems(1).Text > "1" Then
+                fMain.L図面数1.Text = fＨデータ.LVＨ基本.Items(6).SubItems(1).Text
+            Else
+                ' Without a stored page count, 68 rows fit on a page, so 150 rows give
+                ' Math.Ceiling(150 / 68) = 3 pages.
+                fMain.L図面数1.Text = Math.Ceiling(CInt(fＨデータ.LVＨ基本.Items(2).SubItems(1).Text) / 68)
+            End If
+            fMain.Lﾍﾛﾝ数.Text = fＨデータ.LVＨ基本.Items(6).SubItems(1).Text
+        Else
+            MessageBox.Show("表示するデータはありません",
+            "ＨＳヘロン＆平積展開図", MessageBoxButtons.OK, MessageBoxIcon.Stop)
+
+            Exit Sub
+        End If
+        'MainのTB番号1にテキスト"1"を入れる
+
+        fMain.TB番号1.Text = 1
+        fMain.TB表番号.Text = 1
+        ' LV数量表 must hold at least one row here, or the index throws.
+        fMain.L表名1.Text = fＨデータ.LV数量表.Items(0).SubItems(1).Text
+        '作図画面タブの
+        'グループ
+        '非表示になるもの
+        '非表示になるもの(展開図の境界が表示される)-Enter4回 変更なし-Enter1回
+
+        '非表示になるもの
+        fMain.TB1反転.Enabled = False
+        fMain.TB1CAD.Enabled = False
+        fMain.TB1DXF.Enabled = False
+        fMain.TB1Excel.Enabled = True
+        fMain.TS区切線1.Visible = True
+        fMain.TB2実測値.Visible = True
+        fMain.TS区切線2.Visible = False
+        fMain.TSB展開数量.Visible = False
+        fMain.TS区切線3.Visible = False
+        fMain.TSB幅員種別.Visible = False
+        fMain.TS区切線4.Visible = False
+        fMain.TSLabel数量表サイズ.Visible = False
+        fMain.TSB数量表サイズ.Visible = False
+        fMain.TS区切線5.Visible = False
+        fMain.TSLabel表題サイズ.Visible = False
+        fMain.TSB表題サイズ.Visible = False
+
+        'ヘロン番号 図面、表番号_,ヘロン数 図面数,表名
+        fMain.ヘロン前へ.Visible = True
+        fMain.TS区切線7.Visible = True
+        fMain.TB表番号.Visible = True
+        fMain.TS区切線8.Visible = True
+        fMain.ヘロン次へ.Visible = True
+        fMain.TS区切線9.Visible = True
+        fMain.TSLabel3.Visible = True
+        fMain.Lﾍﾛﾝ数.Visible = True
+        fMain.L表名1.Visible = True
+
+        'すべてを非表示-Enter2回　変更なし-Enter4回
+        fMain.GBox表示種別.Visible = False
+        fMain.GBox図面ｻｲｽﾞ.Visible = False
+        fMain.GBox控除.Visible = False
+
+        'MainのTB2実測値の表示と文字の色を切り替える
+        If fＨデータ.LVＨ基本.Items(3).SubItems(5).Text = "2" Then
+            fMain.TB2実測値無し.Checked = True
+            fMain.TB2実測値_赤.Checked = False
+            fMain.TB2実測値_青.Checked = False
+            fMain.TB2実測値.Text = "実測無"
+            fMain.TB2実測値.ForeColor = Color.Black
+        ElseIf fＨデータ.LVＨ基本.Items(3).SubItems(6).Text = "1" Then
+            fMain.TB2実測値無し.Checked = False
+            fMain.TB2実測値_赤.Checked = True
+            fMain.TB2実測値_青.Checked = False
+            fMain.TB2実測値.Text = "実測赤"
+            fMain.TB2実測値.ForeColor = Color.Red
+        Else
+            fMain.TB2実測値無し.Checked = False
+            fMain.TB2実測値_赤.Checked = False
+            fMain.TB2実測値_青.Checked = True
+            fMain.TB2実測値.Text = "実測青"
+            fMain.TB2実測値.ForeColor = Color.Blue
+        End If
+        ' Table views reset the zoom to 100 and the scale to "1".
+        fＨデータ.LVＨ基本.Items(1).SubItems(12).Text = "100"
+        fＨデータ.LVＨ基本.Items(1).SubItems(13).Text = "100"
+        fＨデータ.LVＨ基本.Items(7).SubItems(9).Text = "1"
+        fＨデータ.LVＨ基本.Items(7).SubItems(10).Text = "1"
+
+        fＨデータ.LVＨ基本.Items(7).SubItems(2).Text = "ヘロン計算書"
+        ' Panel1 (drawing) is hidden. Panel3 is hidden and shown again so the table repaints.
+        fＨデータ.Panel1.Visible = False
+        fＨデータ.Panel3.Visible = False
+        fＨデータ.Panel3.Visible = True
+
+    End Sub
+    Private Sub CmnuM数量表_Click _
+    (ByVal sender As Object,
+     ByVal e As System.EventArgs)
+
+        'CmnuM数量表のClickイベントハンドラ
+        '作図画面タブのグループを平積図面(CAD出力)切り替える
+        '作図画面タブ-Enter1回
+        If fＨデータ.LVＨ基本.Items(7).SubItems(2).Text = "平積計算書" Then
+            MessageBox.Show("すでに平積計算書が表示されています。",
+            "ＨＳヘロン＆平積展開図", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            Exit Sub
+        End If
+        If fＨデータ.LVＨ基本.Items(8).SubItems(1).Text > "0" Then
+
+            If fＨデータ.LVＨ基本.Items(5).SubItems(6).Text = "1" Then
+
+                ' 30 rows per page for modes "1" and "2", so 61 rows give 3 pages.
+                fMain.L図面数1.Text = Math.Ceiling(CInt(fＨデータ.LVＨ基本.Items(8).SubItems(1).Text) / 30)
+
+            ElseIf fＨデータ.LVＨ基本.Items(5).SubItems(6).Text = "2" Then
+
+                fMain.L図面数1.Text = Math.Ceiling(CInt(fＨデータ.LVＨ基本.Items(8).SubItems(1).Text) / 30)
+            ElseIf fＨデータ.LVＨ基本.Items(5).SubItems(6).Text = "3" Then
+
+                ' Mode "3" counts from Items(6).SubItems(3) at 34 rows per page. For any other
+                ' mode, L図面数1 keeps its previous text, and that text is stored on the next line.
+                fMain.L図面数1.Text = Math.Ceiling(CInt(fＨデータ.LVＨ基本.Items(6).SubItems(3).Text) / 34)
+                fMain.Radioヘロン控除.Checked = True
+            End If
+
+            ' The page count shown is also kept in the data list.
+            fＨデータ.LVＨ基本.Items(5).SubItems(7).Text = fMain.L図面数1.Text
+        Else
+            MessageBox.Show("表示するデータはありません",
+            "ＨＳヘロン＆平積展開図", MessageBoxButtons.OK, MessageBoxIcon.Stop)
+
+            Exit Sub
+        End If
+        'MainのTB番号1にテキスト"1"を入れる
+        fMain.TB番号1.Text = 1
+        '作図画面タブの
+        'グループ
+        '非表示になるもの
+        '非表示になるもの(展開図の境界が表示される)-Enter4回 変更なし-Enter5回
+        fMain.TB1反転.Enabled = False
+        fMain.TB1CAD.Enabled = False
+        fMain.TB1DXF.Enabled = False
+        fMain.TB1Excel.Enabled = True
+        fMain.TS区切線1.Visible = True
+        fMain.TB2実測値.Visible = True
+        fMain.TS区切線2.Visible = False
+        fMain.TSB展開数量.Visible = False
+        fMain.TS区切線3.Visible = False
+        ' Of this group, only the width type button stays visible for the flat table.
+        fMain.TSB幅員種別.Visible = True
+        fMain.TS区切線4.Visible = False
+        fMain.TSLabel数量表サイズ.Visible = False
+        fMain.TSB数量表サイズ.Visible = False
+        fMain.TS区切線5.Visible = False
+        fMain.TSLabel表題サイズ.Visible = False
+        fMain.TSB表題サイズ.Visible = False
+        'ヘロン番号 画面、表番号_,ヘロン数 画面数,表名
+        fMain.ヘロン前へ.Visible = False
+        fMain.TS区切線7.Visible = False
+        fMain.TB表番号.Visible = False
+        fMain.TS区切線8.Visible = False
+        fMain.ヘロン次へ.Visible = False
+        fMain.TS区切線9.Visible = False
+        fMain.TSLabel3.Visible = False
+        fMain.Lﾍﾛﾝ数.Visible = False
+        fMain.L表名1.Visible = False
+        '図面ｻｲｽﾞを表示する非表示-Enter2回　変更なし-Enter5回
+        'すべてを非表示-Enter2回　変更なし-Enter5回
+        fMain.GBox表示種別.Visible = False
+        fMain.GBox図面ｻｲｽﾞ.Visible = False
+        fMain.GBox控除.Visible = False
+        'MainのTB2実測値の表示と文字の色を切り替える
+        If fＨデータ.LVＨ基本.Items(3).SubItems(5).Text = "2" Then
+            fMain.TB2実測値無し.Checked = True
+            fMain.TB2実測値_赤.Checked = False
+            fMain.TB2実測値_青.Checked = False
+            fMain.TB2実測値.Text = "実測無"
+            fMain.TB2実測値.ForeColor = Color.Black
+        ElseIf fＨデータ.LVＨ基本.Items(3).SubItems(6).Text = "1" Then
+            fMain.TB2実測値無し.Checked = False
+            fMain.TB2実測値_赤.Checked = True
+            fMain.TB2実測値_青.Checked = False
+            fMain.TB2実測値.Text = "実測赤"
+            fMain.TB2実測値.ForeColor = Color.Red
+        Else
+            fMain.TB2実測値無し.Checked = False
+            fMain.TB2実測値_赤.Checked = False
+            fMain.TB2実測値_青.Checked = True
+            fMain.TB2実測値.Text = "実測青"
+            fMain.TB2実測値.ForeColor = Color.Blue
+        End If
+        fＨデータ.LVＨ基本.Items(1).SubItems(12).Text = "100"
+        fＨデータ.LVＨ基本.Items(1).SubItems(13).Text = "100"
+        fＨデータ.LVＨ基本.Items(7).SubItems(9).Text = "1"
+        fＨデータ.LVＨ基本.Items(7).SubItems(10).Text = "1"
+        fＨデータ.LVＨ基本.Items(7).SubItems(2).Text = "平積計算書"
+        fＨデータ.Panel1.Visible = False
+        fＨデータ.Panel3.Visible = False
+        fＨデータ.Panel3.Visible = True
+    End Sub
+
+    Private Sub CmnuSH数量表_Click _
+(ByVal sender As Object,
+ ByVal e As System.EventArgs)
+
+        'CmnuSH数量表のClickイベントハンドラ
+        '作図画面タブのグループに切り替える
+        '作図画面タブ-Enter1回
+        If fＨデータ.LVＨ基本.Items(7).SubItems(2).Text = "接続ヘロン計算書" Then
+            MessageBox.Show("すでに接続ヘロン計算書が表示されています。",
+            "ＨＳヘロン＆平積展開図", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            Exit Sub
+        End If
+        ' The marker and Panel3 change before the data check. With no data, the view is already
+        ' marked as 接続ヘロン計算書 when the message appears, and a repeat click reports it as shown.
+        fＨデータ.LVＨ基本.Items(7).SubItems(2).Text = "接続ヘロン計算書"
+        fＨデータ.Panel1.Visible = False
+        fＨデータ.Panel3.Visible = False
+        fＨデータ.Panel3.Visible = True
+        If fＨデータ.LVＨ基本.Items(4).SubItems(1).Text > "0" Then
+            ' 68 rows per page, as in the Heron table.
+            fMain.L図面数1.Text = Math.Ceiling(CInt(fＨデータ.LVＨ基本.Items(4).SubItems(1).Text) / 68)
+
+        Else
+            MessageBox.Show("表示するデータはありません",
+            "ＨＳヘロン＆平積展開図", MessageBoxButtons.OK, MessageBoxIcon.Stop)
+
+            Exit Sub
+        End If
+        'MainのTB番号1にテキスト"1"を入れる
+        fMain.TB番号1.Text = 1
+        '作図画面タブの
+        'グループ
+        '非表示になるもの
+        '非表示になるもの(展開図の境界が表示される)-Enter4回 変更なし-Enter1回
+        fMain.TB1反転.Enabled = False
+        fMain.TB1CAD.Enabled = False
+        fMain.TB1DXF.Enabled = False
+        ' This view enables none of the four output buttons.
+        fMain.TB1Excel.Enabled = False
+        fMain.TS区切線1.Visible = True
+        fMain.TB2実測値.Visible = True
+        fMain.TS区切線2.Visible = False
+        fMain.TSB展開数量.Visible = False
+        fMain.TS区切線3.Visible = False
+        fMain.TSB幅員種別.Visible = False
+        fMain.TS区切線4.Visible = False
+        fMain.TSLabel数量表サイズ.Visible = False
+        fMain.TSB数量表サイズ.Visible = False
+        fMain.TS区切線5.Visible = False
+        fMain.TSLabel表題サイズ.Visible = False
+        fMain.TSB表題サイズ.Visible = False
+        'ヘロン番号 画面、表番号_,ヘロン数 画面数,表名
+        fMain.ヘロン前へ.Visible = False
+        fMain.TS区切線7.Visible = False
+        fMain.TB表番号.Visible = False
+        fMain.TS区切線8.Visible = False
+        fMain.ヘロン次へ.Visible = False
+        fMain.TS区切線9.Visible = False
+        fMain.TSLabel3.Visible = False
+        fMain.Lﾍﾛﾝ数.Visible = False
+        fMain.L表名1.Visible = False
+        '図面ｻｲｽﾞを表示する非表示-Enter2回　変更なし-Enter4回
+        'すべてを非表示-Enter2回　変更なし-Enter4回
+        fMain.GBox表示種別.Visible = False
+        fMain.GBox図面ｻｲｽﾞ.Visible = False
+        fMain.GBox控除.Visible = False
+        'MainのTB2実測値の表示と文字の色を切り替える
+        If fＨデータ.LVＨ基本.Items(3).SubItems(5).Text = "2" Then
+            fMain.TB2実測値無し.Checked = True
+            fMain.TB2実測値_赤.Checked = False
+            fMain.TB2実測値_青.Checked = False
+            fMain.TB2実測値.Text = "実測無"
+            fMain.TB2実測値.ForeColor = Color.Black
+        ElseIf fＨデータ.LVＨ基本.Items(3).SubItems(6).Text = "1" Then
+            fMain.TB2実測値無し.Checked = False
+            fMain.TB2実測値_赤.Checked = True
+            fMain.TB2実測値_青.Checked = False
+            fMain.TB2実測値.Text = "実測赤"
+            fMain.TB2実測値.ForeColor = Color.Red
+        Else
+            fMain.TB2実測値無し.Checked = False
+            fMain.TB2実測値_赤.Checked = False
+            fMain.TB2実測値_青.Checked = True
+            fMain.TB2実測値.Text = "実測青"
+            fMain.TB2実測値.ForeColor = Color.Blue
+        End If
+        fＨデータ.LVＨ基本.Items(1).SubItems(12).Text = "100"
+        fＨデータ.LVＨ基本.Items(1).SubItems(13).Text = "100"
+        fＨデータ.LVＨ基本.Items(7).SubItems(9).Text = "1"
+        fＨデータ.LVＨ基本.Items(7).SubItems(10).Text = "1"
+        fＨデータ.LVＨ基本.Items(7).SubItems(2).Text = "接続ヘロン計算書"
+        fＨデータ.Panel1.Visible = False
+        fＨデータ.Panel3.Visible = False
+        fＨデータ.Panel3.Visible = True
+    End Sub
+End Class
