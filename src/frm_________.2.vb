@@ -8,7 +8,7 @@ Partial Public Class frmヘロンデータシート
 
 #Region "フォーム・イベント処理 =================================================================================="
 
-    Private Sub CmnuK数量表_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CmnuK数量表_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CmnuK数量表.Click
 
         ' The triangle deduction table wins when both tables have rows. Row 7 of LVＨ基本 must exist,
         ' or indexing throws.

@@ -88,7 +88,7 @@ Partial Public Class frmヘロンデータシート
     End Sub
     Private Sub Cmnuデータ入力_Click _
      (ByVal sender As Object,
-      ByVal e As System.EventArgs)
+      ByVal e As System.EventArgs) Handles Cmnuデータ入力.Click
         'Cmnuデータ入力のClickイベントハンドラ
         Dim f As New frmヘロン入力
         ' Modal, so this form waits until the input dialog closes.
@@ -96,7 +96,7 @@ Partial Public Class frmヘロンデータシート
     End Sub
     Private Sub Cmnu作図詳細_Click _
      (ByVal sender As Object,
-      ByVal e As System.EventArgs)
+      ByVal e As System.EventArgs) Handles Cmnu作図詳細.Click
         'Cmnu作図詳細のClickイベントハンドラ
         Dim f As New frmヘロン詳細設定
         f.ShowDialog()
@@ -104,7 +104,7 @@ Partial Public Class frmヘロンデータシート
 
     Private Sub Cmnu線反転_Click _
        (ByVal sender As Object,
-        ByVal e As System.EventArgs)
+        ByVal e As System.EventArgs) Handles Cmnu線反転.Click
         'Cmnu線反転のClickイベントハンドラ
         Dim f As New frm線反転
         ' Only the exact text "0" blocks the dialog.
@@ -118,7 +118,7 @@ Partial Public Class frmヘロンデータシート
     End Sub
     Private Sub Cmnu展開図_Click _
     (ByVal sender As Object,
-     ByVal e As System.EventArgs)
+     ByVal e As System.EventArgs) Handles Cmnu展開図.Click
         'Cmnu展開図のClickイベントハンドラ
         '作図画面タブのグループに切り替える
         '作図画面タブ-Enter1回
@@ -230,7 +230,7 @@ Partial Public Class frmヘロンデータシート
 
     Private Sub CmnuH数量表_Click _
 (ByVal sender As Object,
- ByVal e As System.EventArgs)
+ ByVal e As System.EventArgs) Handles CmnuH数量表.Click
 
         'CmnuH数量表のClickイベントハンドラ
 
@@ -339,7 +339,7 @@ Partial Public Class frmヘロンデータシート
     End Sub
     Private Sub CmnuM数量表_Click _
     (ByVal sender As Object,
-     ByVal e As System.EventArgs)
+     ByVal e As System.EventArgs) Handles CmnuM数量表.Click
 
         'CmnuM数量表のClickイベントハンドラ
         '作図画面タブのグループを平積図面(CAD出力)切り替える
@@ -445,7 +445,7 @@ Partial Public Class frmヘロンデータシート
 
     Private Sub CmnuSH数量表_Click _
 (ByVal sender As Object,
- ByVal e As System.EventArgs)
+ ByVal e As System.EventArgs) Handles CmnuSH数量表.Click
 
         'CmnuSH数量表のClickイベントハンドラ
         '作図画面タブのグループに切り替える

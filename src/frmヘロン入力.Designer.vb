@@ -1,0 +1,3 @@
+Partial Class frmヘロン入力
+    Inherits System.Windows.Forms.Form
+End Class

@@ -1,0 +1,2 @@
+Public Class frmヘロン入力
+End Class

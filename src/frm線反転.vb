@@ -1,0 +1,2 @@
+Public Class frm線反転
+End Class
