@@ -61,6 +61,22 @@ Module 補助
     End Function
 
     ''' <summary>
+    ''' Adds one row through the input form as a user does: fills the text boxes of tab タブ in order
+    ''' with 値 and clicks its 新規追加.
+    ''' </summary>
+    Sub 入力する(ByVal タブ As Integer, ByVal ParamArray 値() As String)
+        Dim f As New frmヘロン入力
+        f.Show()
+        f.TabControl1.SelectedIndex = タブ
+        Dim 欄() As TextBox = f.TabControl1.SelectedTab.Controls.OfType(Of TextBox)().OrderBy(Function(t) t.TabIndex).ToArray()
+        For i As Integer = 0 To 値.Length - 1
+            欄(i).Text = 値(i)
+        Next
+        f.TabControl1.SelectedTab.Controls.OfType(Of Button)().Single().PerformClick()
+        f.Close()
+    End Sub
+
+    ''' <summary>
     ''' Raises a control's protected event method, such as OnMouseDown or OnPaint.
     ''' </summary>
     Sub 発生(ByVal c As Control, ByVal 名前 As String, ByVal e As EventArgs)
