@@ -458,7 +458,7 @@ Partial Class frmMain
         Me.GBox表示種別.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.GBox表示種別.Controls.Add(Me.Checkヘロン)
         Me.GBox表示種別.Controls.Add(Me.Check平積)
-        Me.GBox表示種別.Location = New System.Drawing.Point(876, 80)
+        Me.GBox表示種別.Location = New System.Drawing.Point(820, 80)
         Me.GBox表示種別.Name = "GBox表示種別"
         Me.GBox表示種別.Size = New System.Drawing.Size(130, 44)
         Me.GBox表示種別.TabIndex = 3
@@ -483,7 +483,7 @@ Partial Class frmMain
         'GBox図面ｻｲｽﾞ
         '
         Me.GBox図面ｻｲｽﾞ.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.GBox図面ｻｲｽﾞ.Location = New System.Drawing.Point(740, 80)
+        Me.GBox図面ｻｲｽﾞ.Location = New System.Drawing.Point(684, 80)
         Me.GBox図面ｻｲｽﾞ.Name = "GBox図面ｻｲｽﾞ"
         Me.GBox図面ｻｲｽﾞ.Size = New System.Drawing.Size(130, 44)
         Me.GBox図面ｻｲｽﾞ.TabIndex = 4
@@ -496,7 +496,7 @@ Partial Class frmMain
         Me.GBox控除.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.GBox控除.Controls.Add(Me.Radioヘロン控除)
         Me.GBox控除.Controls.Add(Me.Radio平積控除)
-        Me.GBox控除.Location = New System.Drawing.Point(876, 80)
+        Me.GBox控除.Location = New System.Drawing.Point(820, 80)
         Me.GBox控除.Name = "GBox控除"
         Me.GBox控除.Size = New System.Drawing.Size(130, 44)
         Me.GBox控除.TabIndex = 5
@@ -521,7 +521,7 @@ Partial Class frmMain
         'GBoxヘロン単図
         '
         Me.GBoxヘロン単図.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.GBoxヘロン単図.Location = New System.Drawing.Point(604, 80)
+        Me.GBoxヘロン単図.Location = New System.Drawing.Point(548, 80)
         Me.GBoxヘロン単図.Name = "GBoxヘロン単図"
         Me.GBoxヘロン単図.Size = New System.Drawing.Size(130, 44)
         Me.GBoxヘロン単図.TabIndex = 6
@@ -532,7 +532,7 @@ Partial Class frmMain
         'frmMain
         '
         Me.AutoScaleBaseSize = New System.Drawing.Size(5, 12)
-        Me.ClientSize = New System.Drawing.Size(1016, 700)
+        Me.ClientSize = New System.Drawing.Size(960, 640)
         Me.Controls.Add(Me.GBoxヘロン単図)
         Me.Controls.Add(Me.GBox控除)
         Me.Controls.Add(Me.GBox図面ｻｲｽﾞ)

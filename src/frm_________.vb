@@ -538,4 +538,138 @@ Partial Public Class frmヘロンデータシート
         fＨデータ.Panel3.Visible = False
         fＨデータ.Panel3.Visible = True
     End Sub
+
+    ''' <summary>
+    ''' 展開図. The triangles of ListView2 and ListView4 stand side by side on one base line, side A on
+    ''' it and the third corner from B and C, and the strip of ListView3 lies below them along its
+    ''' centre line. Lengths are metres at 20 pixels a metre, scaled by the cells that
+    ''' Panel1_MouseDown switches.
+    ''' </summary>
+    Private Sub Panel1_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles Panel1.Paint
+        Const 倍率 As Single = 20
+        Const 余白 As Single = 20
+        Dim g As Graphics = e.Graphics
+        g.ScaleTransform(Val(LVＨ基本.Items(7).SubItems(9).Text), Val(LVＨ基本.Items(7).SubItems(10).Text))
+        Dim 中央 As New StringFormat With {.Alignment = StringAlignment.Center, .LineAlignment = StringAlignment.Center}
+
+        '三角形(記号, Ａ辺, Ｂ辺, Ｃ辺, 面積)
+        Dim 三角 As New List(Of String())
+        For Each r As ListViewItem In ListView2.Items
+            三角.Add(New String() {r.SubItems(1).Text, r.SubItems(10).Text, r.SubItems(11).Text, r.SubItems(12).Text, r.SubItems(14).Text})
+        Next
+        For Each r As ListViewItem In ListView4.Items
+            三角.Add(New String() {r.SubItems(1).Text, r.SubItems(5).Text, r.SubItems(6).Text, r.SubItems(7).Text, r.SubItems(9).Text})
+        Next
+        '頂点はＡ辺の始点からＢ辺、終点からＣ辺の距離にある
+        Dim 最高 As Double = 0
+        For Each t As String() In 三角
+            Dim a As Double = Val(t(1))
+            Dim dx As Double = (a * a + Val(t(2)) ^ 2 - Val(t(3)) ^ 2) / (2 * a)
+            最高 = Math.Max(最高, Math.Sqrt(Math.Max(0, Val(t(2)) ^ 2 - dx * dx)))
+        Next
+        Dim 底 As Single = 余白 + 最高 * 倍率
+        Dim x As Single = 余白
+        For Each t As String() In 三角
+            Dim a As Double = Val(t(1))
+            Dim dx As Double = (a * a + Val(t(2)) ^ 2 - Val(t(3)) ^ 2) / (2 * a)
+            Dim h As Double = Math.Sqrt(Math.Max(0, Val(t(2)) ^ 2 - dx * dx))
+            Dim 始 As Single = x - Math.Min(0, dx) * 倍率
+            Dim p() As PointF = {New PointF(始, 底), New PointF(始 + a * 倍率, 底), New PointF(始 + dx * 倍率, 底 - h * 倍率)}
+            g.DrawPolygon(黒線1, p)
+            g.DrawString(t(0) & vbCrLf & t(4), ﾌｫﾝﾄ9G, Brushes.Black, (p(0).X + p(1).X + p(2).X) / 3, (p(0).Y + p(1).Y + p(2).Y) / 3, 中央)
+            x = 始 + Math.Max(a, dx) * 倍率 + 余白
+        Next
+
+        '平積: 測点ごとの横断線(左幅員が上、右幅員が下)、外形線、区間ごとの斜線
+        Dim 最大左 As Double = 0
+        For Each r As ListViewItem In ListView3.Items
+            最大左 = Math.Max(最大左, Val(r.SubItems(7).Text))
+        Next
+        Dim 中心 As Single = 底 + 余白 + 最大左 * 倍率
+        Dim 前上, 前下 As PointF
+        For i As Integer = 0 To ListView3.Items.Count - 1
+            Dim r As ListViewItem = ListView3.Items(i)
+            Dim sx As Single = 余白 + Val(r.SubItems(5).Text) * 倍率
+            Dim 上 As New PointF(sx, 中心 - Val(r.SubItems(7).Text) * 倍率)
+            Dim 下 As New PointF(sx, 中心 + Val(r.SubItems(8).Text) * 倍率)
+            g.DrawLine(黒線1, 上, 下)
+            g.DrawString(r.SubItems(3).Text, ﾌｫﾝﾄ9G, Brushes.Black, sx, 下.Y + 10, 中央)
+            If i > 0 Then
+                g.DrawLine(赤線1, 前上.X, 中心, sx, 中心)
+                g.DrawLine(黒線2, 前上, 上)
+                g.DrawLine(黒線2, 前下, 下)
+                If r.SubItems(2).Text = "2" Then
+                    g.DrawLine(青線1, 前下, 上)
+                Else
+                    g.DrawLine(青線1, 前上, 下)
+                End If
+            End If
+            前上 = 上
+            前下 = 下
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' 計算書: the table of the list that the view marker names, scaled by the cells that
+    ''' Panel3_MouseDown switches.
+    ''' </summary>
+    Private Sub Panel3_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles Panel3.Paint
+        Dim g As Graphics = e.Graphics
+        g.ScaleTransform(Val(LVＨ基本.Items(7).SubItems(9).Text), Val(LVＨ基本.Items(7).SubItems(10).Text))
+        Dim ヘロン() As String = {"記号", "Ａ辺", "Ｂ辺", "Ｃ辺", "Ｓ", "面積"}
+        Dim 控除() As String = {"控除名", "数量", "単位面積", "面積"}
+        Select Case LVＨ基本.Items(7).SubItems(2).Text
+            Case "ヘロン計算書"
+                If ListView2.Items.Count > 0 Then g.DrawString(LV数量表.Items(0).SubItems(1).Text, ﾌｫﾝﾄ14G, Brushes.Black, 20, 15)
+                計算表(g, ListView2, ヘロン, New Integer() {1, 10, 11, 12, 13, 14}, 1)
+            Case "接続ヘロン計算書"
+                計算表(g, ListView4, ヘロン, New Integer() {1, 5, 6, 7, 8, 9}, 1)
+            Case "平積計算書"
+                計算表(g, ListView3, New String() {"測点", "単距離", "左幅員", "右幅員", "左平均幅員", "右平均幅員", "左面積", "右面積"}, New Integer() {3, 6, 7, 8, 9, 10, 11, 12}, 2)
+            Case "控除ヘロン計算書"
+                計算表(g, LVH控除, 控除, New Integer() {2, 3, 4, 5}, 1)
+            Case "控除平積計算書"
+                計算表(g, LVM控除, 控除, New Integer() {2, 3, 4, 5}, 1)
+        End Select
+    End Sub
+
+    ''' <summary>
+    ''' A ruled table of the columns 列 of lv: a header row, a row for each list row and, when there
+    ''' are rows, a 合計 row with the totals of the last 合計列数 columns.
+    ''' </summary>
+    Private Sub 計算表(ByVal g As Graphics, ByVal lv As ListView, ByVal 見出し() As String, ByVal 列() As Integer, ByVal 合計列数 As Integer)
+        Const 左 As Single = 20
+        Const 上 As Single = 50
+        Const 幅 As Single = 90
+        Const 高さ As Single = 24
+        Dim 右寄せ As New StringFormat With {.Alignment = StringAlignment.Far}
+        Dim 行数 As Integer = lv.Items.Count
+        For j As Integer = 0 To 列.Length - 1
+            g.DrawString(見出し(j), ﾌｫﾝﾄ10G, Brushes.Black, 左 + j * 幅 + 4, 上 + 4)
+            Dim 合計 As Double = 0
+            For i As Integer = 0 To 行数 - 1
+                Dim 文字 As String = lv.Items(i).SubItems(列(j)).Text
+                合計 = 合計 + Val(文字)
+                If j = 0 Then
+                    g.DrawString(文字, ﾌｫﾝﾄ10G, Brushes.Black, 左 + 4, 上 + (i + 1) * 高さ + 4)
+                Else
+                    g.DrawString(文字, ﾌｫﾝﾄ10G, Brushes.Black, New RectangleF(左 + j * 幅, 上 + (i + 1) * 高さ + 4, 幅 - 4, 高さ), 右寄せ)
+                End If
+            Next
+            If 行数 > 0 And j >= 列.Length - 合計列数 Then
+                g.DrawString(Format(合計, "0.00"), ﾌｫﾝﾄ10G, Brushes.Black, New RectangleF(左 + j * 幅, 上 + (行数 + 1) * 高さ + 4, 幅 - 4, 高さ), 右寄せ)
+            End If
+        Next
+        If 行数 > 0 Then
+            g.DrawString("合計", ﾌｫﾝﾄ10G, Brushes.Black, 左 + 4, 上 + (行数 + 1) * 高さ + 4)
+            行数 = 行数 + 1
+        End If
+        '罫線
+        For i As Integer = 0 To 行数 + 1
+            g.DrawLine(黒線1, 左, 上 + i * 高さ, 左 + 列.Length * 幅, 上 + i * 高さ)
+        Next
+        For j As Integer = 0 To 列.Length
+            g.DrawLine(黒線1, 左 + j * 幅, 上, 左 + j * 幅, 上 + (行数 + 1) * 高さ)
+        Next
+    End Sub
 End Class
