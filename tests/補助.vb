@@ -39,7 +39,8 @@ Module 補助
                     f.DialogResult = 返事
                 Else
                     記録.Add(f.Name)
-                    If 応答 Is Nothing Then f.Close() Else 応答(f)
+                    '応答 may open a modal window of its own, so it runs after this Tick returns
+                    If 応答 Is Nothing Then f.Close() Else f.BeginInvoke(Sub() 応答(f))
                 End If
             End Sub
         t.Start()
