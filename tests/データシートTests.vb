@@ -1,5 +1,6 @@
 <TestFixture>
 Public Class データシートTests
+    Inherits 画面試験
 
     Private h As frmヘロンデータシート
 
@@ -7,15 +8,6 @@ Public Class データシートTests
     Public Sub 準備()
         h = 新規()
     End Sub
-
-    <TearDown>
-    Public Sub 後始末()
-        全て閉じる()
-    End Sub
-
-    Private Function 基本(ByVal 行 As Integer, ByVal 列 As Integer) As ListViewItem.ListViewSubItem
-        Return h.LVＨ基本.Items(行).SubItems(列)
-    End Function
 
     <Test>
     Public Sub 展開図表示は計算書から作図画面に切り替え二度目は断る()

@@ -1,10 +1,6 @@
 <TestFixture>
 Public Class 主画面Tests
-
-    <TearDown>
-    Public Sub 後始末()
-        全て閉じる()
-    End Sub
+    Inherits 画面試験
 
     Private Function 説明画面() As frm操作説明
         Return Application.OpenForms.OfType(Of frm操作説明)().FirstOrDefault()

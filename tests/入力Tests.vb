@@ -1,10 +1,6 @@
 <TestFixture>
 Public Class 入力Tests
-
-    <TearDown>
-    Public Sub 後始末()
-        全て閉じる()
-    End Sub
+    Inherits 画面試験
 
     Private Function 列(ByVal r As ListViewItem, ByVal ParamArray 番号() As Integer) As String()
         Return 番号.Select(Function(i) r.SubItems(i).Text).ToArray()

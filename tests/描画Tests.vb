@@ -1,10 +1,6 @@
 <TestFixture>
 Public Class 描画Tests
-
-    <TearDown>
-    Public Sub 後始末()
-        全て閉じる()
-    End Sub
+    Inherits 画面試験
 
     ''' <summary>
     ''' Paints the panel through its own Paint event into a white bitmap.

@@ -1,10 +1,6 @@
 <TestFixture>
 Public Class 線反転Tests
-
-    <TearDown>
-    Public Sub 後始末()
-        全て閉じる()
-    End Sub
+    Inherits 画面試験
 
     <Test>
     Public Sub 反転は選んだ測点だけ1と2を切り替える()

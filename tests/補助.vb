@@ -84,6 +84,13 @@ Module 補助
         GetType(Control).GetMethod(名前, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, New Object() {e})
     End Sub
 
+    ''' <summary>
+    ''' A cell of the shown sheet's LVＨ基本.
+    ''' </summary>
+    Function 基本(ByVal 行 As Integer, ByVal 列 As Integer) As ListViewItem.ListViewSubItem
+        Return fＨデータ.LVＨ基本.Items(行).SubItems(列)
+    End Function
+
     Sub 全て閉じる()
         For Each f As Form In Application.OpenForms.Cast(Of Form)().Reverse().ToList()
             f.Dispose()
@@ -91,3 +98,13 @@ Module 補助
     End Sub
 
 End Module
+
+''' <summary>
+''' Each test closes the windows it opened.
+''' </summary>
+Public MustInherit Class 画面試験
+    <TearDown>
+    Public Sub 後始末()
+        全て閉じる()
+    End Sub
+End Class

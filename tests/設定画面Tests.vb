@@ -1,5 +1,6 @@
 <TestFixture>
 Public Class 設定画面Tests
+    Inherits 画面試験
 
     Private h As frmヘロンデータシート
 
@@ -7,15 +8,6 @@ Public Class 設定画面Tests
     Public Sub 準備()
         h = 新規()
     End Sub
-
-    <TearDown>
-    Public Sub 後始末()
-        全て閉じる()
-    End Sub
-
-    Private Function 基本(ByVal 行 As Integer, ByVal 列 As Integer) As ListViewItem.ListViewSubItem
-        Return fＨデータ.LVＨ基本.Items(行).SubItems(列)
-    End Function
 
     Private Function 詳細設定() As frmヘロン詳細設定
         Dim f As New frmヘロン詳細設定

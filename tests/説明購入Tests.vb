@@ -2,11 +2,7 @@ Imports Microsoft.Win32
 
 <TestFixture>
 Public Class 説明購入Tests
-
-    <TearDown>
-    Public Sub 後始末()
-        全て閉じる()
-    End Sub
+    Inherits 画面試験
 
     ''' <summary>
     ''' The tutorial as ヘルプ → 簡易説明 opens it.

@@ -1,12 +1,6 @@
-Imports Microsoft.Win32
-
 <TestFixture>
 Public Class 起動Tests
-
-    <TearDown>
-    Public Sub 後始末()
-        全て閉じる()
-    End Sub
+    Inherits 画面試験
 
     <Test>
     Public Sub 起動した主画面がfMainになる()
