@@ -9,8 +9,14 @@ Public Class frmMain
     Private Sub frmMain_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         fMain = Me
         '簡易説明は「今後表示しない」が選ばれるまで起動時に表示する
-        Dim key As RegistryKey = Registry.CurrentUser.OpenSubKey("software\OBTARIX Office\heron")
-        If key Is Nothing OrElse CStr(key.GetValue("Ksetumei")) <> "1" Then
+        Dim key As RegistryKey = Registry.CurrentUser.CreateSubKey("software\OBTARIX Office\heron")
+        '仮パスワード(５から始まり０で終わる８桁)はこのPCで最初の起動時に作り、購入手続に表示する
+        If key.GetValue("仮PassNO") Is Nothing Then
+            key.SetValue("仮PassNO", "5" & New Random().Next(1000000).ToString("000000") & "0")
+        End If
+        Dim 説明 As String = CStr(key.GetValue("Ksetumei"))
+        key.Close()
+        If 説明 <> "1" Then
             Dim f As New frm操作説明
             f.Show(Me)
         End If

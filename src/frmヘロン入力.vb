@@ -91,14 +91,16 @@ Public Class frmヘロン入力
 
     ''' <summary>
     ''' A station of the strip. Its widths are averaged with the station before (the first station
-    ''' with itself), and each side's area is 単距離 × that average.
+    ''' with itself), and each side's area is 単距離 × that average. 単距離 may be 0, as at the
+    ''' strip's first station.
     ''' </summary>
     Private Sub BtnM追加_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnM追加.Click
-        Dim v() As Double = 数値(Txt単距離, Txt左幅員, Txt右幅員)
-        If v Is Nothing Then
-            入力エラー("単距離と幅員は0より大きい数値で入力して下さい。")
+        Dim 幅() As Double = 数値(Txt左幅員, Txt右幅員)
+        If 幅 Is Nothing OrElse Not IsNumeric(Txt単距離.Text) OrElse CDbl(Txt単距離.Text) < 0 Then
+            入力エラー("単距離は0以上、幅員は0より大きい数値で入力して下さい。")
             Exit Sub
         End If
+        Dim v() As Double = {CDbl(Txt単距離.Text), 幅(0), 幅(1)}
         Dim n As Integer = fＨデータ.ListView3.Items.Count
         Dim 距離 As Double = v(0)
         Dim 左前 As Double = v(1)

@@ -34,12 +34,14 @@ Public Class 入力Tests
     <Test>
     Public Sub 平積は前の測点との平均幅員で面積を出す()
         新規()
-        入力する(2, "No.1", "20", "3", "4")
+        入力する(2, "No.0", "0", "3", "4")
+        入力する(2, "No.1", "20", "3.5", "4.5")
         入力する(2, "No.2", "10", "5", "4")
-        Assert.That(列(fＨデータ.ListView3.Items(0), 2, 5, 9, 10, 11, 12), [Is].EqualTo({"1", "20", "3.000", "4.000", "60.00", "80.00"}))
-        Assert.That(列(fＨデータ.ListView3.Items(1), 0, 1, 2, 3, 5, 6, 7, 8, 9, 10, 11, 12),
-                    [Is].EqualTo({"2", "2", "1", "No.2", "30", "10", "5", "4", "4.000", "4.000", "40.00", "40.00"}))
-        Assert.That(fＨデータ.LVＨ基本.Items(8).SubItems(1).Text, [Is].EqualTo("2"))
+        Assert.That(列(fＨデータ.ListView3.Items(0), 2, 5, 9, 10, 11, 12), [Is].EqualTo({"1", "0", "3.000", "4.000", "0.00", "0.00"}))
+        Assert.That(列(fＨデータ.ListView3.Items(1), 5, 9, 10, 11, 12), [Is].EqualTo({"20", "3.250", "4.250", "65.00", "85.00"}))
+        Assert.That(列(fＨデータ.ListView3.Items(2), 0, 1, 2, 3, 5, 6, 7, 8, 9, 10, 11, 12),
+                    [Is].EqualTo({"3", "3", "1", "No.2", "30", "10", "5", "4", "4.250", "4.250", "42.50", "42.50"}))
+        Assert.That(fＨデータ.LVＨ基本.Items(8).SubItems(1).Text, [Is].EqualTo("3"))
     End Sub
 
     <Test>
@@ -62,13 +64,15 @@ Public Class 入力Tests
     End Sub
 
     <Test>
-    Public Sub 数値でない値や三角形にならない辺は断る()
+    Public Sub 数値でない値や三角形にならない辺と負の単距離は断る()
         新規()
         For Each 辺 As String() In {New String() {"", "4", "5"}, New String() {"3", "0", "5"}, New String() {"1", "2", "5"}}
             Assert.That(実行(Sub() 入力する(0, "A", 辺(0), 辺(1), 辺(2))).Count, [Is].EqualTo(1))
         Next
         Assert.That(fＨデータ.ListView2.Items.Count, [Is].EqualTo(0))
         Assert.That(fＨデータ.LVＨ基本.Items(2).SubItems(1).Text, [Is].EqualTo("0"))
+        Assert.That(実行(Sub() 入力する(2, "No.0", "-5", "3", "4")), [Is].EqualTo({"単距離は0以上、幅員は0より大きい数値で入力して下さい。"}))
+        Assert.That(fＨデータ.ListView3.Items.Count, [Is].EqualTo(0))
     End Sub
 
 End Class

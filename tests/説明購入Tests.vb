@@ -61,16 +61,20 @@ Public Class 説明購入Tests
     End Sub
 
     <Test>
-    Public Sub 購入手続は仮パスワードを表示する()
-        起動()
-        Registry.CurrentUser.CreateSubKey("Software\OBTARIX Office\heron").SetValue("仮PassNO", "A12345")
-        Dim 表示 As String = Nothing
-        実行(Sub() fMain.Mnu購入手続.PerformClick(),
-             Sub(f)
-                 表示 = CType(f, frm購入手続).Label4.Text
-                 f.Close()
-             End Sub)
-        Assert.That(表示, [Is].EqualTo("A12345"))
+    Public Sub 購入手続は最初の起動で作った仮パスワードを表示する()
+        Registry.CurrentUser.CreateSubKey("Software\OBTARIX Office\heron").DeleteValue("仮PassNO", False)
+        Dim 表示 As New List(Of String)
+        For i As Integer = 1 To 2
+            起動()
+            実行(Sub() fMain.Mnu購入手続.PerformClick(),
+                 Sub(f)
+                     表示.Add(CType(f, frm購入手続).Label4.Text)
+                     f.Close()
+                 End Sub)
+            全て閉じる()
+        Next
+        Assert.That(表示(0), Does.Match("^5[0-9]{6}0$"))
+        Assert.That(表示(1), [Is].EqualTo(表示(0)))
     End Sub
 
 End Class
