@@ -540,17 +540,42 @@ Partial Public Class frmヘロンデータシート
     End Sub
 
     ''' <summary>
+    ''' A cell of LVＨ基本, where 図面詳細設定 keeps its choices; a flag is on when it holds "1".
+    ''' </summary>
+    Private Function 設定(ByVal 行 As Integer, ByVal 列 As Integer) As String
+        Return LVＨ基本.Items(行).SubItems(列).Text
+    End Function
+
+    ''' <summary>
+    ''' The pen of a colour number of 図面詳細設定 (1 黒 … 11 白), 2 pixels wide when 太線; black for
+    ''' any other text.
+    ''' </summary>
+    Private Function 色線(ByVal 番号 As String, Optional ByVal 太線 As Boolean = False) As Pen
+        If 太線 Then Return If(Choose(Val(番号), 黒線2, 赤線2, 青線2, 黄線2, 緑線2, 茶線2, 紫線2, 鼠線2, 金線2, 水線2, 白線2), 黒線2)
+        Return If(Choose(Val(番号), 黒線1, 赤線1, 青線1, 黄線1, 緑線1, 茶線1, 紫線1, 鼠線1, 金線1, 水線1, 白線1), 黒線1)
+    End Function
+
+    ''' <summary>
     ''' 展開図. The triangles of ListView2 and ListView4 stand side by side on one base line, side A on
     ''' it and the third corner from B and C, and the strip of ListView3 lies below them along its
     ''' centre line. Lengths are metres at 20 pixels a metre, scaled by the cells that
-    ''' Panel1_MouseDown switches.
+    ''' Panel1_MouseDown switches. Colours, the frame, the title, the title block, the grid and the
+    ''' texts follow the settings of 図面詳細設定.
     ''' </summary>
     Private Sub Panel1_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles Panel1.Paint
         Const 倍率 As Single = 20
         Const 余白 As Single = 20
+        Const 上端 As Single = 60 'タイトルの下
+        Const 表題幅 As Single = 320
+        Const 表題行 As Single = 20
         Dim g As Graphics = e.Graphics
+        g.Clear(If(Choose(Val(設定(7, 4)), Color.White, Color.Silver, Color.Gainsboro, Color.SkyBlue, Color.LightCyan, Color.Azure,
+                          Color.Green, Color.LightGreen, Color.RosyBrown, Color.PaleGoldenrod, Color.LemonChiffon, Color.Thistle), Color.White))
         g.ScaleTransform(Val(LVＨ基本.Items(7).SubItems(9).Text), Val(LVＨ基本.Items(7).SubItems(10).Text))
         Dim 中央 As New StringFormat With {.Alignment = StringAlignment.Center, .LineAlignment = StringAlignment.Center}
+        Dim ヘロン線 As Pen = 色線(設定(3, 7))
+        Dim 平積線 As Pen = 色線(設定(5, 11))
+        Dim 平積外形線 As Pen = 色線(設定(5, 11), True)
 
         '三角形(記号, Ａ辺, Ｂ辺, Ｃ辺, 面積)
         Dim 三角 As New List(Of String())
@@ -562,42 +587,96 @@ Partial Public Class frmヘロンデータシート
         Next
         '頂点はＡ辺の始点からＢ辺、終点からＣ辺の距離にある
         Dim 最高 As Double = 0
+        Dim 右端 As Single = 余白 * 2 + 表題幅
+        Dim x As Single = 余白
         For Each t As String() In 三角
             Dim a As Double = Val(t(1))
             Dim dx As Double = (a * a + Val(t(2)) ^ 2 - Val(t(3)) ^ 2) / (2 * a)
             最高 = Math.Max(最高, Math.Sqrt(Math.Max(0, Val(t(2)) ^ 2 - dx * dx)))
+            x = x + (Math.Max(a, dx) - Math.Min(0, dx)) * 倍率 + 余白
         Next
-        Dim 底 As Single = 余白 + 最高 * 倍率
-        Dim x As Single = 余白
+        右端 = Math.Max(右端, x)
+        Dim 底 As Single = 上端 + 最高 * 倍率
+
+        '平積の大きさ
+        Dim 最大左 As Double = 0
+        Dim 最大右 As Double = 0
+        Dim 下端 As Single = 底 + 余白
+        For Each r As ListViewItem In ListView3.Items
+            最大左 = Math.Max(最大左, Val(r.SubItems(7).Text))
+            最大右 = Math.Max(最大右, Val(r.SubItems(8).Text))
+            右端 = Math.Max(右端, 余白 * 2 + Val(r.SubItems(5).Text) * 倍率)
+        Next
+        Dim 中心 As Single = 底 + 余白 + 最大左 * 倍率
+        If ListView3.Items.Count > 0 Then 下端 = 中心 + 最大右 * 倍率 + 余白 * 1.5
+        '図面の範囲。表題欄はその右下に入る
+        Dim 枠 As New RectangleF(余白 / 2, 余白 / 2, 右端 - 余白, 下端 - 余白 / 2)
+        If 設定(3, 2) = "1" Then 枠.Height = 枠.Height + 表題行 * 7
+
+        If 設定(7, 3) = "1" Then
+            For gx As Single = 枠.Left To 枠.Right Step 倍率
+                g.DrawLine(鼠線1, gx, 枠.Top, gx, 枠.Bottom)
+            Next
+            For gy As Single = 枠.Top To 枠.Bottom Step 倍率
+                g.DrawLine(鼠線1, 枠.Left, gy, 枠.Right, gy)
+            Next
+        End If
+        If 設定(3, 1) = "1" Then g.DrawRectangle(色線(設定(3, 9), True), 枠.X, 枠.Y, 枠.Width, 枠.Height)
+        If 設定(3, 3) = "1" Then g.DrawString(設定(1, 1), ﾌｫﾝﾄ20G, Brushes.Black, 右端 / 2, (余白 + 上端) / 2, 中央)
+        If 設定(3, 2) = "1" Then
+            Dim 項目() As String = {"工事名", "", "", "施工箇所", "図面種類", "図面番号", "事務所名"}
+            Dim 内容() As String = {設定(1, 2), 設定(1, 3), 設定(1, 4), 設定(1, 5), 設定(1, 6), 設定(1, 7) & " / " & 設定(1, 8), 設定(1, 9)}
+            Dim 表 As New RectangleF(枠.Right - 表題幅, 枠.Bottom - 表題行 * 7, 表題幅, 表題行 * 7)
+            For i As Integer = 0 To 6
+                g.DrawLine(黒線1, 表.Left, 表.Top + i * 表題行, 表.Right, 表.Top + i * 表題行)
+                g.DrawString(項目(i), ﾌｫﾝﾄ9G, Brushes.Black, 表.Left + 4, 表.Top + i * 表題行 + 4)
+                g.DrawString(内容(i), ﾌｫﾝﾄ9G, Brushes.Black, 表.Left + 84, 表.Top + i * 表題行 + 4)
+            Next
+            g.DrawRectangle(黒線1, 表.X, 表.Y, 表.Width, 表.Height)
+            g.DrawLine(黒線1, 表.Left + 80, 表.Top, 表.Left + 80, 表.Bottom)
+        End If
+
+        x = 余白
         For Each t As String() In 三角
             Dim a As Double = Val(t(1))
             Dim dx As Double = (a * a + Val(t(2)) ^ 2 - Val(t(3)) ^ 2) / (2 * a)
             Dim h As Double = Math.Sqrt(Math.Max(0, Val(t(2)) ^ 2 - dx * dx))
             Dim 始 As Single = x - Math.Min(0, dx) * 倍率
             Dim p() As PointF = {New PointF(始, 底), New PointF(始 + a * 倍率, 底), New PointF(始 + dx * 倍率, 底 - h * 倍率)}
-            g.DrawPolygon(黒線1, p)
-            g.DrawString(t(0) & vbCrLf & t(4), ﾌｫﾝﾄ9G, Brushes.Black, (p(0).X + p(1).X + p(2).X) / 3, (p(0).Y + p(1).Y + p(2).Y) / 3, 中央)
+            Dim 重心 As New PointF((p(0).X + p(1).X + p(2).X) / 3, (p(0).Y + p(1).Y + p(2).Y) / 3)
+            g.DrawPolygon(ヘロン線, p)
+            '記号の下に面積
+            Dim 行 As Single = ﾌｫﾝﾄ9G.GetHeight(g)
+            g.DrawString(t(0), ﾌｫﾝﾄ9G, Brushes.Black, 重心.X, 重心.Y - 行 / 2, 中央)
+            g.DrawString(t(4), ﾌｫﾝﾄ9G, Brushes.Black, 重心.X, 重心.Y + 行 / 2, 中央)
+            If 設定(3, 12) = "1" Then
+                Dim 径 As Single = Math.Max(g.MeasureString(t(0), ﾌｫﾝﾄ9G).Width, 行) + 2
+                g.DrawEllipse(ヘロン線, 重心.X - 径 / 2, 重心.Y - 行 / 2 - 径 / 2, 径, 径)
+            End If
             x = 始 + Math.Max(a, dx) * 倍率 + 余白
         Next
 
         '平積: 測点ごとの横断線(左幅員が上、右幅員が下)、外形線、区間ごとの斜線
-        Dim 最大左 As Double = 0
-        For Each r As ListViewItem In ListView3.Items
-            最大左 = Math.Max(最大左, Val(r.SubItems(7).Text))
-        Next
-        Dim 中心 As Single = 底 + 余白 + 最大左 * 倍率
         Dim 前上, 前下 As PointF
         For i As Integer = 0 To ListView3.Items.Count - 1
             Dim r As ListViewItem = ListView3.Items(i)
             Dim sx As Single = 余白 + Val(r.SubItems(5).Text) * 倍率
             Dim 上 As New PointF(sx, 中心 - Val(r.SubItems(7).Text) * 倍率)
             Dim 下 As New PointF(sx, 中心 + Val(r.SubItems(8).Text) * 倍率)
-            g.DrawLine(黒線1, 上, 下)
+            g.DrawLine(平積線, 上, 下)
             g.DrawString(r.SubItems(3).Text, ﾌｫﾝﾄ9G, Brushes.Black, sx, 下.Y + 10, 中央)
+            '幅員: 1 は左右の幅員、2 は全幅
+            If 設定(5, 6) = "1" Then
+                g.DrawString(r.SubItems(7).Text, ﾌｫﾝﾄ9G, Brushes.Black, sx + 2, (上.Y + 中心) / 2)
+                g.DrawString(r.SubItems(8).Text, ﾌｫﾝﾄ9G, Brushes.Black, sx + 2, (下.Y + 中心) / 2)
+            ElseIf 設定(5, 6) = "2" Then
+                g.DrawString(Val(r.SubItems(7).Text) + Val(r.SubItems(8).Text), ﾌｫﾝﾄ9G, Brushes.Black, sx + 2, 中心)
+            End If
             If i > 0 Then
-                g.DrawLine(赤線1, 前上.X, 中心, sx, 中心)
-                g.DrawLine(黒線2, 前上, 上)
-                g.DrawLine(黒線2, 前下, 下)
+                If 設定(5, 1) = "1" Then g.DrawLine(赤線1, 前上.X, 中心, sx, 中心)
+                If 設定(5, 5) = "1" Then g.DrawString(r.SubItems(6).Text, ﾌｫﾝﾄ9G, Brushes.Black, (前上.X + sx) / 2, 中心 - 8, 中央)
+                g.DrawLine(平積外形線, 前上, 上)
+                g.DrawLine(平積外形線, 前下, 下)
                 If r.SubItems(2).Text = "2" Then
                     g.DrawLine(青線1, 前下, 上)
                 Else
@@ -611,33 +690,41 @@ Partial Public Class frmヘロンデータシート
 
     ''' <summary>
     ''' 計算書: the table of the list that the view marker names, scaled by the cells that
-    ''' Panel3_MouseDown switches.
+    ''' Panel3_MouseDown switches. The rules take 数量表線色 of 図面詳細設定, and the Heron tables
+    ''' have their S column while ヘロン計算書（S欄） is on.
     ''' </summary>
     Private Sub Panel3_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles Panel3.Paint
         Dim g As Graphics = e.Graphics
         g.ScaleTransform(Val(LVＨ基本.Items(7).SubItems(9).Text), Val(LVＨ基本.Items(7).SubItems(10).Text))
         Dim ヘロン() As String = {"記号", "Ａ辺", "Ｂ辺", "Ｃ辺", "Ｓ", "面積"}
+        Dim ヘロン列() As Integer = {1, 10, 11, 12, 13, 14}
+        Dim 接続列() As Integer = {1, 5, 6, 7, 8, 9}
+        If 設定(5, 3) <> "1" Then
+            ヘロン = New String() {"記号", "Ａ辺", "Ｂ辺", "Ｃ辺", "面積"}
+            ヘロン列 = New Integer() {1, 10, 11, 12, 14}
+            接続列 = New Integer() {1, 5, 6, 7, 9}
+        End If
         Dim 控除() As String = {"控除名", "数量", "単位面積", "面積"}
         Select Case LVＨ基本.Items(7).SubItems(2).Text
             Case "ヘロン計算書"
                 If ListView2.Items.Count > 0 Then g.DrawString(LV数量表.Items(0).SubItems(1).Text, ﾌｫﾝﾄ14G, Brushes.Black, 20, 15)
-                計算表(g, ListView2, ヘロン, New Integer() {1, 10, 11, 12, 13, 14}, 1)
+                計算表(g, ListView2, ヘロン, ヘロン列, 1, 色線(設定(3, 8)))
             Case "接続ヘロン計算書"
-                計算表(g, ListView4, ヘロン, New Integer() {1, 5, 6, 7, 8, 9}, 1)
+                計算表(g, ListView4, ヘロン, 接続列, 1, 色線(設定(3, 8)))
             Case "平積計算書"
-                計算表(g, ListView3, New String() {"測点", "単距離", "左幅員", "右幅員", "左平均幅員", "右平均幅員", "左面積", "右面積"}, New Integer() {3, 6, 7, 8, 9, 10, 11, 12}, 2)
+                計算表(g, ListView3, New String() {"測点", "単距離", "左幅員", "右幅員", "左平均幅員", "右平均幅員", "左面積", "右面積"}, New Integer() {3, 6, 7, 8, 9, 10, 11, 12}, 2, 色線(設定(5, 12)))
             Case "控除ヘロン計算書"
-                計算表(g, LVH控除, 控除, New Integer() {2, 3, 4, 5}, 1)
+                計算表(g, LVH控除, 控除, New Integer() {2, 3, 4, 5}, 1, 色線(設定(3, 8)))
             Case "控除平積計算書"
-                計算表(g, LVM控除, 控除, New Integer() {2, 3, 4, 5}, 1)
+                計算表(g, LVM控除, 控除, New Integer() {2, 3, 4, 5}, 1, 色線(設定(5, 12)))
         End Select
     End Sub
 
     ''' <summary>
-    ''' A ruled table of the columns 列 of lv: a header row, a row for each list row and, when there
-    ''' are rows, a 合計 row with the totals of the last 合計列数 columns.
+    ''' A table of the columns 列 of lv, ruled with 線: a header row, a row for each list row and, when
+    ''' there are rows, a 合計 row with the totals of the last 合計列数 columns.
     ''' </summary>
-    Private Sub 計算表(ByVal g As Graphics, ByVal lv As ListView, ByVal 見出し() As String, ByVal 列() As Integer, ByVal 合計列数 As Integer)
+    Private Sub 計算表(ByVal g As Graphics, ByVal lv As ListView, ByVal 見出し() As String, ByVal 列() As Integer, ByVal 合計列数 As Integer, ByVal 線 As Pen)
         Const 左 As Single = 20
         Const 上 As Single = 50
         Const 幅 As Single = 90
@@ -666,10 +753,10 @@ Partial Public Class frmヘロンデータシート
         End If
         '罫線
         For i As Integer = 0 To 行数 + 1
-            g.DrawLine(黒線1, 左, 上 + i * 高さ, 左 + 列.Length * 幅, 上 + i * 高さ)
+            g.DrawLine(線, 左, 上 + i * 高さ, 左 + 列.Length * 幅, 上 + i * 高さ)
         Next
         For j As Integer = 0 To 列.Length
-            g.DrawLine(黒線1, 左 + j * 幅, 上, 左 + j * 幅, 上 + (行数 + 1) * 高さ)
+            g.DrawLine(線, 左 + j * 幅, 上, 左 + j * 幅, 上 + (行数 + 1) * 高さ)
         Next
     End Sub
 End Class

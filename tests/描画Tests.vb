@@ -32,6 +32,9 @@ Public Class 描画Tests
     Public Sub 三角形のＡ辺は長さと縮尺の位置に描かれる()
         新規()
         入力する(0, "A", "10", "6", "8")
+        'タイトルと表題欄は外す
+        基本(3, 2).Text = "2"
+        基本(3, 3).Text = "2"
         Dim 等倍 As List(Of Point) = 点(描く(fＨデータ.Panel1), AddressOf 黒)
         Assert.That(等倍.Max(Function(p) p.X) - 等倍.Min(Function(p) p.X), [Is].EqualTo(10 * 20).Within(2))
         fＨデータ.LVＨ基本.Items(7).SubItems(9).Text = "2"
@@ -79,6 +82,61 @@ Public Class 描画Tests
         Dim 一行 As Integer = 罫線()
         入力する(1, "S2", "3", "4", "5")
         Assert.That(罫線(), [Is].EqualTo(一行 + 1))
+    End Sub
+
+    ''' <summary>
+    ''' 図面詳細設定 as a user works it: 応答 changes the dialog, then 決定.
+    ''' </summary>
+    Private Sub 詳細設定(ByVal 応答 As Action(Of frmヘロン詳細設定))
+        実行(Sub() fＨデータ.Cmnu作図詳細.PerformClick(),
+             Sub(f)
+                 応答(f)
+                 CType(f, frmヘロン詳細設定).Btn決定.PerformClick()
+             End Sub)
+    End Sub
+
+    <Test>
+    Public Sub 展開図は詳細設定の線色と枠線で描かれる()
+        新規()
+        入力する(0, "A", "10", "6", "8")
+        Dim 赤 As Func(Of Color, Boolean) = Function(c) c.R > 200 And c.G < 60 And c.B < 60
+        Dim 緑 As Func(Of Color, Boolean) = Function(c) c.G > 100 And c.R < 60 And c.B < 60
+        Assert.That(点(描く(fＨデータ.Panel1), 赤), [Is].Empty)
+        Assert.That(点(描く(fＨデータ.Panel1), 緑), [Is].Not.Empty)
+        詳細設定(Sub(d)
+                 d.ComboH1.Text = "2"
+                 d.CheckH1.Checked = False
+             End Sub)
+        Dim b As Bitmap = 描く(fＨデータ.Panel1)
+        Assert.That(点(b, 赤), [Is].Not.Empty)
+        Assert.That(点(b, 緑), [Is].Empty)
+    End Sub
+
+    ''' <summary>
+    ''' Counts the table's vertical rules: runs of pixel columns that are black for 60 pixels or more.
+    ''' </summary>
+    <Test>
+    Public Sub ヘロン計算書はS欄を外すと一列減る()
+        新規()
+        入力する(0, "A", "3", "4", "5")
+        fＨデータ.CmnuH数量表.PerformClick()
+        Dim 縦罫線 = Function() As Integer
+                       Dim b As Bitmap = 描く(fＨデータ.Panel3)
+                       Dim n As Integer = 0
+                       Dim 前 As Boolean = False
+                       For x As Integer = 0 To b.Width - 1
+                           Dim 黒数 As Integer = 0
+                           For y As Integer = 0 To b.Height - 1
+                               If 黒(b.GetPixel(x, y)) Then 黒数 = 黒数 + 1
+                           Next
+                           If 黒数 >= 60 And Not 前 Then n = n + 1
+                           前 = 黒数 >= 60
+                       Next
+                       Return n
+                   End Function
+        Assert.That(縦罫線(), [Is].EqualTo(7))
+        詳細設定(Sub(d) d.CheckH7.Checked = False)
+        Assert.That(縦罫線(), [Is].EqualTo(6))
     End Sub
 
 End Class
