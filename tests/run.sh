@@ -4,11 +4,8 @@
 set -e
 cd "$(dirname "$0")"
 dotnet build WindowsApplication1.Tests.vbproj -nologo -v:q
-if [ -z "$DISPLAY" ]; then
-  Xvfb :97 -screen 0 1280x1024x24 >/dev/null 2>&1 &
-  trap "kill $!" EXIT
-  export DISPLAY=:97
-  sleep 1
-fi
 runner=~/.nuget/packages/nunit.consolerunner/3.22.0/tools/nunit3-console.exe
-HOME=$(mktemp -d) mono "$runner" bin/Debug/net48/WindowsApplication1.Tests.dll --inprocess --noresult "$@"
+# Without a display, xvfb-run starts Xvfb on a free display number and waits until it is ready.
+x=()
+[ -n "$DISPLAY" ] || x=(xvfb-run -a -s "-screen 0 1280x1024x24")
+HOME=$(mktemp -d) "${x[@]}" mono "$runner" bin/Debug/net48/WindowsApplication1.Tests.dll --inprocess --noresult "$@"
