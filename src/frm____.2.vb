@@ -53,9 +53,9 @@ Public Class frm操作説明
         GroupBox1.Visible = False
         PictureBox1.Visible = True
 
-        ' Tab 1 has screenshots for pages 1 to 13. The end message appears only once n has already
-        ' reached 14. Until then each click advances n by one.
-        If n = 14 Then
+        ' Tab 1 has screenshots for pages 1 to 13. The end message appears on the click after page
+        ' 13. Until then each click advances n by one.
+        If n = 13 Then
             MessageBox.Show("簡易操作説明は終わりました、それでは新規よりお始め下さい。", "ＨＳヘロン＆平積展開図", MessageBoxButtons.OK, MessageBoxIcon.Information)
         Else
             ' The displayed count is set from n, and the branches below compare that text, not n.
@@ -63,8 +63,7 @@ Public Class frm操作説明
             Lblカウント.Text = n
         End If
         ' The dispatch compares the counter text with "1" to "13". Page k shows the hidden
-        ' PictureBox(k+1) image and the LabelHk text, so page 8 shows PictureBox9 and LabelH8. A
-        ' count with no branch, such as 14, leaves the previous screenshot and title on screen.
+        ' PictureBox(k+1) image and the LabelHk text, so page 8 shows PictureBox9 and LabelH8.
         If Lblカウント.Text = "1" Then
             PictureBox1.Image = PictureBox2.Image
             Labelタイトル.Text = LabelH1.Text
@@ -126,12 +125,11 @@ Public Class frm操作説明
             PictureBox1.Visible = False
             GroupBox1.Visible = True
         Else
-            ' Stepping from 1 to 0 matches no branch below, so the page 1 image stays on screen.
-            ' The menu group box returns only on the next Back press, when n is 0.
+            ' Stepping from 1 to 0 brings the menu group box back.
             n = n - 1
             Lblカウント.Text = n
-            PictureBox1.Visible = True
-            GroupBox1.Visible = False
+            PictureBox1.Visible = (n <> 0)
+            GroupBox1.Visible = (n = 0)
         End If
 
         ' This uses the same page-to-image table as the forward handler. The two tables must be
@@ -281,8 +279,8 @@ Public Class frm操作説明
         Else
             nM = nM - 1
             LblMカウント.Text = nM
-            PictureBoxM1.Visible = True
-            GroupBoxM1.Visible = False
+            PictureBoxM1.Visible = (nM <> 0)
+            GroupBoxM1.Visible = (nM = 0)
         End If
 
         If LblMカウント.Text = "1" Then
@@ -329,9 +327,8 @@ Public Class frm操作説明
         GroupBoxMH1.Visible = False
         PictureBoxMH1.Visible = True
 
-        ' Tab 3 has screenshots for pages 1 to 4. The end message appears only after nMH has
-        ' reached 5.
-        If nMH = 5 Then
+        ' Tab 3 has screenshots for pages 1 to 4. The end message appears on the click after page 4.
+        If nMH = 4 Then
             MessageBox.Show("簡易操作説明は終わりました、それでは新規よりお始め下さい。", "ＨＳヘロン＆平積展開図", MessageBoxButtons.OK, MessageBoxIcon.Information)
         Else
             nMH = nMH + 1
@@ -368,8 +365,8 @@ Public Class frm操作説明
         Else
             nMH = nMH - 1
             LblMHカウント.Text = nMH
-            PictureBoxMH1.Visible = True
-            GroupBoxMH1.Visible = False
+            PictureBoxMH1.Visible = (nMH <> 0)
+            GroupBoxMH1.Visible = (nMH = 0)
         End If
 
         If LblMHカウント.Text = "1" Then

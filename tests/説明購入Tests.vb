@@ -38,11 +38,12 @@ Public Class 説明購入Tests
     End Sub
 
     <Test>
-    Public Sub 最初の頁で戻ると断りメニューに戻る()
+    Public Sub 最初の頁で戻るとメニューに戻りメニューで戻ると断る()
         Dim f As frm操作説明 = 説明()
         f.Button1.PerformClick()
         f.Button2.PerformClick()
-        Assert.That(f.GroupBox1.Visible, [Is].False)
+        Assert.That(f.GroupBox1.Visible, [Is].True)
+        Assert.That(f.PictureBox1.Visible, [Is].False)
         Assert.That(実行(Sub() f.Button2.PerformClick()), [Is].EqualTo({"これより前はありません。"}))
         Assert.That(f.GroupBox1.Visible, [Is].True)
         Assert.That(f.PictureBox1.Visible, [Is].False)
