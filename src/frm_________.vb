@@ -46,7 +46,7 @@ Partial Public Class frmヘロンデータシート
 
         If e.Button <> System.Windows.Forms.MouseButtons.Right Then
             '右クリック以外のとき
-            If fＨデータ.LVＨ基本.Items(7).SubItems(9).Text = w Then
+            If Val(fＨデータ.LVＨ基本.Items(7).SubItems(9).Text) = Val(w) Then
                 ' 1 / (2600 / h1) is h1 / 2600, so a form 650 high gives 0.25. The Double is
                 ' turned into text on assignment, so it will not equal w on the next click.
                 fＨデータ.LVＨ基本.Items(7).SubItems(9).Text = 1 / (2600 / h1)
@@ -71,9 +71,9 @@ Partial Public Class frmヘロンデータシート
 
         If e.Button <> System.Windows.Forms.MouseButtons.Right Then
             '右クリック以外のとき
-            If fＨデータ.LVＨ基本.Items(7).SubItems(9).Text = "1.0" Then
-                ' h1 / 1300, so a form 650 high gives 0.5. Any text other than "1.0", including
-                ' the "1" the table commands store, goes to "1.0" instead.
+            If Val(fＨデータ.LVＨ基本.Items(7).SubItems(9).Text) = 1 Then
+                ' Scale 1, as "1.0" or as the "1" the table commands store, goes to h1 / 1300, so
+                ' a form 650 high gives 0.5. Any other scale goes back to "1.0".
                 fＨデータ.LVＨ基本.Items(7).SubItems(9).Text = 1 / (1300 / h1)
                 fＨデータ.LVＨ基本.Items(7).SubItems(10).Text = 1 / (1300 / h1)
             Else
@@ -90,30 +90,33 @@ Partial Public Class frmヘロンデータシート
      (ByVal sender As Object,
       ByVal e As System.EventArgs) Handles Cmnuデータ入力.Click
         'Cmnuデータ入力のClickイベントハンドラ
-        Dim f As New frmヘロン入力
-        ' Modal, so this form waits until the input dialog closes.
-        f.ShowDialog()
+        Using f As New frmヘロン入力
+            ' Modal, so this form waits until the input dialog closes.
+            f.ShowDialog()
+        End Using
     End Sub
     Private Sub Cmnu作図詳細_Click _
      (ByVal sender As Object,
       ByVal e As System.EventArgs) Handles Cmnu作図詳細.Click
         'Cmnu作図詳細のClickイベントハンドラ
-        Dim f As New frmヘロン詳細設定
-        f.ShowDialog()
+        Using f As New frmヘロン詳細設定
+            f.ShowDialog()
+        End Using
     End Sub
 
     Private Sub Cmnu線反転_Click _
        (ByVal sender As Object,
         ByVal e As System.EventArgs) Handles Cmnu線反転.Click
         'Cmnu線反転のClickイベントハンドラ
-        Dim f As New frm線反転
-        ' Only the exact text "0" blocks the dialog.
-        If fＨデータ.LVＨ基本.Items(8).SubItems(1).Text = "0" Then
-            MessageBox.Show("線反転するデータは有りません。",
-            "ＨＳヘロン＆平積展開図", MessageBoxButtons.OK, MessageBoxIcon.Information)
-            Exit Sub
-        End If
-        f.ShowDialog()
+        Using f As New frm線反転
+            ' Only the exact text "0" blocks the dialog.
+            If fＨデータ.LVＨ基本.Items(8).SubItems(1).Text = "0" Then
+                MessageBox.Show("線反転するデータは有りません。",
+                "ＨＳヘロン＆平積展開図", MessageBoxButtons.OK, MessageBoxIcon.Information)
+                Exit Sub
+            End If
+            f.ShowDialog()
+        End Using
 
     End Sub
     Private Sub Cmnu展開図_Click _
@@ -455,15 +458,14 @@ Partial Public Class frmヘロンデータシート
             "ＨＳヘロン＆平積展開図", MessageBoxButtons.OK, MessageBoxIcon.Information)
             Exit Sub
         End If
-        ' The marker and Panel3 change before the data check. With no data, the view is already
-        ' marked as 接続ヘロン計算書 when the message appears, and a repeat click reports it as shown.
-        fＨデータ.LVＨ基本.Items(7).SubItems(2).Text = "接続ヘロン計算書"
-        fＨデータ.Panel1.Visible = False
-        fＨデータ.Panel3.Visible = False
-        fＨデータ.Panel3.Visible = True
         If fＨデータ.LVＨ基本.Items(4).SubItems(1).Text > "0" Then
             ' 68 rows per page, as in the Heron table.
             fMain.L図面数1.Text = Math.Ceiling(CInt(fＨデータ.LVＨ基本.Items(4).SubItems(1).Text) / 68)
+            ' The marker and Panel3 change only when there is data; with none, the view stays.
+            fＨデータ.LVＨ基本.Items(7).SubItems(2).Text = "接続ヘロン計算書"
+            fＨデータ.Panel1.Visible = False
+            fＨデータ.Panel3.Visible = False
+            fＨデータ.Panel3.Visible = True
 
         Else
             MessageBox.Show("表示するデータはありません",

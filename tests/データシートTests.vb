@@ -60,12 +60,11 @@ Public Class データシートTests
     End Sub
 
     <Test>
-    Public Sub 数量表接続ヘロンはデータがなくても表示を切り替えてから断る()
+    Public Sub 数量表接続ヘロンはデータがなければ表示を変えずに断る()
         Assert.That(実行(Sub() h.CmnuSH数量表.PerformClick()), [Is].EqualTo({"表示するデータはありません"}))
-        Assert.That(基本(7, 2).Text, [Is].EqualTo("接続ヘロン計算書"))
-        Assert.That(実行(Sub() h.CmnuSH数量表.PerformClick()), [Is].EqualTo({"すでに接続ヘロン計算書が表示されています。"}))
+        Assert.That(基本(7, 2).Text, [Is].EqualTo("ヘロン展開図"))
+        Assert.That(h.Panel1.Visible And Not h.Panel3.Visible, [Is].True)
 
-        基本(7, 2).Text = "ヘロン展開図"
         基本(4, 1).Text = "69"
         h.CmnuSH数量表.PerformClick()
         Assert.That(fMain.L図面数1.Text, [Is].EqualTo("2"))
