@@ -84,7 +84,7 @@ Public Class frm図面サイズ
             fＨデータ.LVＨ基本.Items(2).SubItems(2).Text = "10"    '天板天端からの寸法
             fＨデータ.LVＨ基本.Items(8).SubItems(10).Text = "200"  '距離　下重なり幅
             fＨデータ.LVＨ基本.Items(8).SubItems(11).Text = "250" '幅　下重なり幅
-            fＨデータ.LVＨ基本.Items(8).SubItems(13).Text = "15"    '天板天端からの寸法
+            fＨデータ.LVＨ基本.Items(8).SubItems(13).Text = "10"    '天板天端からの寸法
             fＨデータ.LVＨ基本.Items(4).SubItems(10).Text = "450"  '距離　下重なり幅
             fＨデータ.LVＨ基本.Items(4).SubItems(11).Text = "400" '幅　下重なり幅
             fＨデータ.LVＨ基本.Items(4).SubItems(2).Text = "25"    '天板天端からの寸法

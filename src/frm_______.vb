@@ -372,14 +372,15 @@ Partial Public Class frmヘロン詳細設定
     ''' into three triangles sharing edges. The figure does not scale with the panel size.
     ''' </summary>
     Private Sub Panel1_Paint(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles Panel1.Paint
-        Dim p As New Pen(Color.Black, 2)
-        e.Graphics.DrawLine(p, 60, 100, 120, 100)
-        e.Graphics.DrawLine(p, 60, 100, 90, 50)
-        e.Graphics.DrawLine(p, 90, 50, 120, 100)
-        e.Graphics.DrawLine(p, 90, 50, 150, 50)
-        e.Graphics.DrawLine(p, 150, 50, 120, 100)
-        e.Graphics.DrawLine(p, 120, 100, 180, 100)
-        e.Graphics.DrawLine(p, 150, 50, 180, 100)
+        Using p As New Pen(Color.Black, 2)
+            e.Graphics.DrawLine(p, 60, 100, 120, 100)
+            e.Graphics.DrawLine(p, 60, 100, 90, 50)
+            e.Graphics.DrawLine(p, 90, 50, 120, 100)
+            e.Graphics.DrawLine(p, 90, 50, 150, 50)
+            e.Graphics.DrawLine(p, 150, 50, 120, 100)
+            e.Graphics.DrawLine(p, 120, 100, 180, 100)
+            e.Graphics.DrawLine(p, 150, 50, 180, 100)
+        End Using
 
     End Sub
 
