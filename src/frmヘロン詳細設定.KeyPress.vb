@@ -110,7 +110,7 @@ L0:
 
     Private Sub CheckH1_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles CheckH1.MouseLeave
 
-        Me.CheckH1.BackColor = System.Drawing.Color.FromArgb(CType(CType(240, Byte), Integer), CType(CType(240, Byte), Integer), CType(CType(240, Byte), Integer))
+        Me.CheckH1.BackColor = System.Drawing.Color.FromArgb(240, 240, 240)
 
     End Sub
 
@@ -122,7 +122,7 @@ L0:
 
     Private Sub CheckH2_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles CheckH2.MouseLeave
 
-        Me.CheckH2.BackColor = System.Drawing.Color.FromArgb(CType(CType(240, Byte), Integer), CType(CType(240, Byte), Integer), CType(CType(240, Byte), Integer))
+        Me.CheckH2.BackColor = System.Drawing.Color.FromArgb(240, 240, 240)
 
     End Sub
 
@@ -134,7 +134,7 @@ L0:
 
     Private Sub CheckH3_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles CheckH3.MouseLeave
 
-        Me.CheckH3.BackColor = System.Drawing.Color.FromArgb(CType(CType(240, Byte), Integer), CType(CType(240, Byte), Integer), CType(CType(240, Byte), Integer))
+        Me.CheckH3.BackColor = System.Drawing.Color.FromArgb(240, 240, 240)
 
     End Sub
 
@@ -167,7 +167,7 @@ L0:
 
     Private Sub CheckH6_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles CheckH6.MouseLeave
 
-        Me.CheckH6.BackColor = System.Drawing.Color.FromArgb(CType(CType(240, Byte), Integer), CType(CType(240, Byte), Integer), CType(CType(240, Byte), Integer))
+        Me.CheckH6.BackColor = System.Drawing.Color.FromArgb(240, 240, 240)
 
     End Sub
 
@@ -179,7 +179,7 @@ L0:
 
     Private Sub CheckH7_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles CheckH7.MouseLeave
 
-        Me.CheckH7.BackColor = System.Drawing.Color.FromArgb(CType(CType(240, Byte), Integer), CType(CType(240, Byte), Integer), CType(CType(240, Byte), Integer))
+        Me.CheckH7.BackColor = System.Drawing.Color.FromArgb(240, 240, 240)
 
     End Sub
 
@@ -195,7 +195,7 @@ L0:
 
     Private Sub btn決定_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Btn決定.MouseLeave
 
-        Me.Btn決定.BackColor = System.Drawing.Color.FromArgb(CType(CType(240, Byte), Integer), CType(CType(240, Byte), Integer), CType(CType(240, Byte), Integer))
+        Me.Btn決定.BackColor = System.Drawing.Color.FromArgb(240, 240, 240)
 
     End Sub
 
@@ -207,7 +207,7 @@ L0:
 
     Private Sub btn閉じる_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Btn閉じる.MouseLeave
 
-        Me.Btn閉じる.BackColor = System.Drawing.Color.FromArgb(CType(CType(240, Byte), Integer), CType(CType(240, Byte), Integer), CType(CType(240, Byte), Integer))
+        Me.Btn閉じる.BackColor = System.Drawing.Color.FromArgb(240, 240, 240)
 
     End Sub
 
@@ -219,7 +219,7 @@ L0:
 
     Private Sub btnH標準設定_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnH標準設定.MouseLeave
 
-        Me.btnH標準設定.BackColor = System.Drawing.Color.FromArgb(CType(CType(240, Byte), Integer), CType(CType(240, Byte), Integer), CType(CType(240, Byte), Integer))
+        Me.btnH標準設定.BackColor = System.Drawing.Color.FromArgb(240, 240, 240)
 
     End Sub
 
@@ -232,7 +232,7 @@ L0:
 
     Private Sub CheckM1_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles CheckM1.MouseLeave
 
-        Me.CheckM1.BackColor = System.Drawing.Color.FromArgb(CType(CType(240, Byte), Integer), CType(CType(240, Byte), Integer), CType(CType(240, Byte), Integer))
+        Me.CheckM1.BackColor = System.Drawing.Color.FromArgb(240, 240, 240)
 
     End Sub
 
@@ -244,7 +244,7 @@ L0:
 
     Private Sub CheckM2_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles CheckM2.MouseLeave
 
-        Me.CheckM2.BackColor = System.Drawing.Color.FromArgb(CType(CType(240, Byte), Integer), CType(CType(240, Byte), Integer), CType(CType(240, Byte), Integer))
+        Me.CheckM2.BackColor = System.Drawing.Color.FromArgb(240, 240, 240)
 
     End Sub
 
@@ -256,7 +256,7 @@ L0:
 
     Private Sub CheckM3_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles CheckM3.MouseLeave
 
-        Me.CheckM3.BackColor = System.Drawing.Color.FromArgb(CType(CType(240, Byte), Integer), CType(CType(240, Byte), Integer), CType(CType(240, Byte), Integer))
+        Me.CheckM3.BackColor = System.Drawing.Color.FromArgb(240, 240, 240)
 
     End Sub
 
@@ -268,7 +268,7 @@ L0:
 
     Private Sub CheckM4_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles CheckM4.MouseLeave
 
-        Me.CheckM4.BackColor = System.Drawing.Color.FromArgb(CType(CType(240, Byte), Integer), CType(CType(240, Byte), Integer), CType(CType(240, Byte), Integer))
+        Me.CheckM4.BackColor = System.Drawing.Color.FromArgb(240, 240, 240)
 
     End Sub
 
@@ -281,7 +281,7 @@ L0:
 
     Private Sub CheckM5_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles CheckM5.MouseLeave
 
-        Me.CheckM5.BackColor = System.Drawing.Color.FromArgb(CType(CType(240, Byte), Integer), CType(CType(240, Byte), Integer), CType(CType(240, Byte), Integer))
+        Me.CheckM5.BackColor = System.Drawing.Color.FromArgb(240, 240, 240)
 
     End Sub
 
@@ -293,7 +293,7 @@ L0:
 
     Private Sub CheckM6_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles CheckM6.MouseLeave
 
-        Me.CheckM6.BackColor = System.Drawing.Color.FromArgb(CType(CType(240, Byte), Integer), CType(CType(240, Byte), Integer), CType(CType(240, Byte), Integer))
+        Me.CheckM6.BackColor = System.Drawing.Color.FromArgb(240, 240, 240)
 
     End Sub
 
@@ -305,7 +305,7 @@ L0:
 
     Private Sub CheckM7_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles CheckM7.MouseLeave
 
-        Me.CheckM7.BackColor = System.Drawing.Color.FromArgb(CType(CType(240, Byte), Integer), CType(CType(240, Byte), Integer), CType(CType(240, Byte), Integer))
+        Me.CheckM7.BackColor = System.Drawing.Color.FromArgb(240, 240, 240)
 
     End Sub
 
@@ -335,7 +335,7 @@ L0:
 
     Private Sub btnM標準設定_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnM標準設定.MouseLeave
 
-        Me.btnM標準設定.BackColor = System.Drawing.Color.FromArgb(CType(CType(240, Byte), Integer), CType(CType(240, Byte), Integer), CType(CType(240, Byte), Integer))
+        Me.btnM標準設定.BackColor = System.Drawing.Color.FromArgb(240, 240, 240)
 
     End Sub
 
@@ -351,7 +351,7 @@ L0:
 
     Private Sub btnM標準設定HO1_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles btn標準設定HO1.MouseLeave
 
-        Me.btn標準設定HO1.BackColor = System.Drawing.Color.FromArgb(CType(CType(240, Byte), Integer), CType(CType(240, Byte), Integer), CType(CType(240, Byte), Integer))
+        Me.btn標準設定HO1.BackColor = System.Drawing.Color.FromArgb(240, 240, 240)
 
     End Sub
 
@@ -367,7 +367,7 @@ L0:
 
     Private Sub btnM標準設定HO２_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles btn標準設定HO２.MouseLeave
 
-        Me.btn標準設定HO２.BackColor = System.Drawing.Color.FromArgb(CType(CType(240, Byte), Integer), CType(CType(240, Byte), Integer), CType(CType(240, Byte), Integer))
+        Me.btn標準設定HO２.BackColor = System.Drawing.Color.FromArgb(240, 240, 240)
 
     End Sub
 

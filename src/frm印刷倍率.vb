@@ -106,7 +106,7 @@ Public Class frm印刷倍率
 
     Private Sub btn決定_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles btn決定.MouseLeave
 
-        Me.btn決定.BackColor = System.Drawing.Color.FromArgb(CType(CType(240, Byte), Integer), CType(CType(240, Byte), Integer), CType(CType(240, Byte), Integer))
+        Me.btn決定.BackColor = System.Drawing.Color.FromArgb(240, 240, 240)
 
     End Sub
 
@@ -118,7 +118,7 @@ Public Class frm印刷倍率
 
     Private Sub btn閉じる_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles btn閉じる.MouseLeave
 
-        Me.btn閉じる.BackColor = System.Drawing.Color.FromArgb(CType(CType(240, Byte), Integer), CType(CType(240, Byte), Integer), CType(CType(240, Byte), Integer))
+        Me.btn閉じる.BackColor = System.Drawing.Color.FromArgb(240, 240, 240)
 
     End Sub
 
