@@ -5,7 +5,7 @@ Partial Public Class frmヘロンデータシート
     ''' Never sets e.Cancel, so the close always goes ahead and leaves the main window with these
     ''' panels hidden and toolbar buttons disabled.
     ''' </summary>
-    Private Sub frmデータシート_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.Closing
+    Private Sub frmヘロンデータシート_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.Closing
         fMain.ﾂｰﾙﾊﾞｰ図番1.Checked = False
         fMain.ToolStrip2.Visible = False
         fMain.GBox表示種別.Visible = False

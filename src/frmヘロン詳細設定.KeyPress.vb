@@ -339,17 +339,13 @@ L0:
 
     End Sub
 
-    ''' <summary>
-    ''' The handler names say btnM, but the Handles clause wires them to btn標準設定HO1 and HO２. The
-    ''' clause decides the wiring, not the name.
-    ''' </summary>
-    Private Sub btnM標準設定HO1_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles btn標準設定HO1.MouseEnter
+    Private Sub btn標準設定HO1_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles btn標準設定HO1.MouseEnter
 
         btn標準設定HO1.BackColor = Color.FromArgb(181, 218, 255)
 
     End Sub
 
-    Private Sub btnM標準設定HO1_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles btn標準設定HO1.MouseLeave
+    Private Sub btn標準設定HO1_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles btn標準設定HO1.MouseLeave
 
         Me.btn標準設定HO1.BackColor = System.Drawing.Color.FromArgb(240, 240, 240)
 
@@ -359,13 +355,13 @@ L0:
     ''' The full-width ２ must be kept exactly as in the field declaration, or the Handles clause no
     ''' longer names the field.
     ''' </summary>
-    Private Sub btnM標準設定HO２_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles btn標準設定HO２.MouseEnter
+    Private Sub btn標準設定HO２_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles btn標準設定HO２.MouseEnter
 
         btn標準設定HO２.BackColor = Color.FromArgb(181, 218, 255)
 
     End Sub
 
-    Private Sub btnM標準設定HO２_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles btn標準設定HO２.MouseLeave
+    Private Sub btn標準設定HO２_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles btn標準設定HO２.MouseLeave
 
         Me.btn標準設定HO２.BackColor = System.Drawing.Color.FromArgb(240, 240, 240)
 

@@ -47,7 +47,7 @@ Public Class frm操作説明
     ''' <summary>
     ''' This hides the menu and shows the next screenshot on tab 1.
     ''' </summary>
-    Private Sub Button1_Click1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Dim dlg As New frmMain
 
         GroupBox1.Visible = False
@@ -110,7 +110,7 @@ Public Class frm操作説明
     ''' <summary>
     ''' This steps tab 1 back one page, or returns to the menu at page 0.
     ''' </summary>
-    Private Sub Button2_Click1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
 
         GroupBox1.Visible = False
         PictureBox1.Visible = True
