@@ -12,7 +12,6 @@ Partial Public Class frmヘロンデータシート
        (ByVal sender As System.Object,
         ByVal e As System.EventArgs) _
         Handles MyBase.Load
-        Dim f As New frmMain
         ' Every handler works through fＨデータ, so it must point at this instance before any click is
         ' handled.
         fＨデータ = Me
@@ -24,10 +23,8 @@ Partial Public Class frmヘロンデータシート
  ByVal e As System.Windows.Forms.MouseEventArgs) _
  Handles Panel1.MouseDown
         'Panel1のMouseDownイベントハンドラ
-        Dim w1 As Double 'フォームの幅
         Dim h1 As Double 'フォームの高さ
 
-        w1 = fＨデータ.Width
         h1 = fＨデータ.Height
         'A1-A4用紙を計算式に乱入する
         If fＨデータ.LVＨ基本.Items(1).SubItems(11).Text = "A1" Then

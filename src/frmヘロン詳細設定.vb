@@ -150,8 +150,7 @@ Partial Public Class frmヘロン詳細設定
         NUpDownM10.Text = fＨデータ.LVＨ基本.Items(10).SubItems(25).Text
         ' CInt needs a number in row 2 subitem 1; empty or non-numeric text raises an exception
         ' here. 0 opens the second tab (index 1), and any other number leaves the tab as it is.
-        Dim B As Integer = CInt(fＨデータ.LVＨ基本.Items(2).SubItems(1).Text)
-        If B = 0 Then
+        If CInt(fＨデータ.LVＨ基本.Items(2).SubItems(1).Text) = 0 Then
             TabControl1.SelectedIndex = 1
         End If
 
@@ -163,7 +162,6 @@ Partial Public Class frmヘロン詳細設定
     ''' check box changes.
     ''' </summary>
     Private Sub Btn決定_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn決定.Click
-        Dim F As New frmヘロンデータシート
         '線路条件の入力
         fＨデータ.LVＨ基本.Items(3).SubItems(7).Text = ComboH1.Text
         fＨデータ.LVＨ基本.Items(3).SubItems(8).Text = ComboH2.Text

@@ -48,8 +48,6 @@ Public Class frm操作説明
     ''' This hides the menu and shows the next screenshot on tab 1.
     ''' </summary>
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        Dim dlg As New frmMain
-
         GroupBox1.Visible = False
         PictureBox1.Visible = True
 
@@ -182,11 +180,9 @@ Public Class frm操作説明
     ''' every OK press, whether or not the box is checked.
     ''' </summary>
     Private Sub BtnOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnOK.Click
-        Dim myKey As RegistryKey
-        myKey = Registry.CurrentUser
         ' CreateSubKey opens the key if it already exists and creates it otherwise. This key is
         ' under HKEY_CURRENT_USER, so the choice is per user.
-        myKey = myKey.CreateSubKey("software\OBTARIX Office\heron")
+        Dim myKey As RegistryKey = Registry.CurrentUser.CreateSubKey("software\OBTARIX Office\heron")
 
         ' The choice is stored only if the user checks the box and then confirms with Yes.
         If CheckBox1.Checked = True Then
@@ -214,8 +210,6 @@ Public Class frm操作説明
 
     '平積
     Private Sub ButtonM1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonM1.Click
-
-        Dim dlg As New frmMain
 
         GroupBoxM1.Visible = False
         PictureBoxM1.Visible = True
@@ -321,8 +315,6 @@ Public Class frm操作説明
     End Sub
     '接続ヘロン
     Private Sub ButtonMH1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonMH1.Click
-
-        Dim dlg As New frmMain
 
         GroupBoxMH1.Visible = False
         PictureBoxMH1.Visible = True
